@@ -4,6 +4,380 @@ Partial Public Class DataSetCinghie
     Partial Public Class RisultatiCinghiaDataTable
         Inherits Global.System.Data.TypedTableBase(Of RisultatiCinghiaRow)
         
+        Private columnNumero As Global.System.Data.DataColumn
+        
+        Private columnRPM As Global.System.Data.DataColumn
+        
+        Private columnDiametro1 As Global.System.Data.DataColumn
+        
+        Private columnDiametro2 As Global.System.Data.DataColumn
+        
+        Private columnRapportoTrasmCalcolato As Global.System.Data.DataColumn
+        
+        Private columnInterasse As Global.System.Data.DataColumn
+        
+        Private columnNomeTipoSezione As Global.System.Data.DataColumn
+        
+        Private columnCodiceTipoSezione As Global.System.Data.DataColumn
+        
+        Private columnCodiceCinghia As Global.System.Data.DataColumn
+        
+        Private columnInterasseCalcolato As Global.System.Data.DataColumn
+        
+        Private columnLunghezzaPrimitiva As Global.System.Data.DataColumn
+        
+        Private columnAngoloAlfa As Global.System.Data.DataColumn
+        
+        Private columnRapportoRapportiTrasm As Global.System.Data.DataColumn
+        
+        Private columnRapportoInterassi As Global.System.Data.DataColumn
+        
+        Private columnPotenzaBaseUNI8980 As Global.System.Data.DataColumn
+        
+        Private columnPotenzaAddizionaleUNI8980 As Global.System.Data.DataColumn
+        
+        Private columnPotenzaTotale As Global.System.Data.DataColumn
+        
+        Private columnCoeffCL As Global.System.Data.DataColumn
+        
+        Private columnCoeffCalfa As Global.System.Data.DataColumn
+        
+        Private columnCoeffCLUNI8980 As Global.System.Data.DataColumn
+        
+        Private columnPotenzaEffettiva As Global.System.Data.DataColumn
+        
+        Private columnNumeroCinghie As Global.System.Data.DataColumn
+        
+        Private columnPotenzaAddizionaleJalnoto As Global.System.Data.DataColumn
+        
+        Private columnAngolo1 As Global.System.Data.DataColumn
+        
+        Private columnAngolo2 As Global.System.Data.DataColumn
+        
+        Private columnTMag1 As Global.System.Data.DataColumn
+        
+        Private columnTmin1 As Global.System.Data.DataColumn
+        
+        Private columnTMag2 As Global.System.Data.DataColumn
+        
+        Private columnTmin2 As Global.System.Data.DataColumn
+        
+        Private columnTMagMax As Global.System.Data.DataColumn
+        
+        Private columnTMinMax As Global.System.Data.DataColumn
+        
+        Private columnVper As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            Me.New(false)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal initExpressions As Boolean)
+            MyBase.New
+            Me.TableName = "RisultatiCinghia"
+            Me.BeginInit
+            Me.InitClass
+            If (initExpressions = true) Then
+                Me.InitExpressions
+            End If
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NumeroColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNumero
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RPMColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRPM
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Diametro1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDiametro1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Diametro2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDiametro2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RapportoTrasmCalcolatoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRapportoTrasmCalcolato
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property InterasseColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInterasse
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NomeTipoSezioneColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNomeTipoSezione
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CodiceTipoSezioneColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodiceTipoSezione
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CodiceCinghiaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodiceCinghia
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property InterasseCalcolatoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInterasseCalcolato
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LunghezzaPrimitivaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLunghezzaPrimitiva
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property AngoloAlfaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAngoloAlfa
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RapportoRapportiTrasmColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRapportoRapportiTrasm
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RapportoInterassiColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRapportoInterassi
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PotenzaBaseUNI8980Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPotenzaBaseUNI8980
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PotenzaAddizionaleUNI8980Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPotenzaAddizionaleUNI8980
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PotenzaTotaleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPotenzaTotale
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CoeffCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCoeffCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CoeffCalfaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCoeffCalfa
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CoeffCLUNI8980Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCoeffCLUNI8980
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PotenzaEffettivaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPotenzaEffettiva
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NumeroCinghieColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNumeroCinghie
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PotenzaAddizionaleCicognaniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPotenzaAddizionaleJalnoto
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Angolo1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAngolo1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Angolo2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAngolo2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TMagMaxColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTMagMax
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TMinMaxColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTMinMax
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property VperColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVper
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event RisultatiCinghiaRowChanging As RisultatiCinghiaRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event RisultatiCinghiaRowChanged As RisultatiCinghiaRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event RisultatiCinghiaRowDeleting As RisultatiCinghiaRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event RisultatiCinghiaRowDeleted As RisultatiCinghiaRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnNumero = MyBase.Columns("Numero")
+            Me.columnRPM = MyBase.Columns("RPM")
+            Me.columnDiametro1 = MyBase.Columns("Diametro1")
+            Me.columnDiametro2 = MyBase.Columns("Diametro2")
+            Me.columnRapportoTrasmCalcolato = MyBase.Columns("RapportoTrasmCalcolato")
+            Me.columnInterasse = MyBase.Columns("Interasse")
+            Me.columnNomeTipoSezione = MyBase.Columns("NomeTipoSezione")
+            Me.columnCodiceTipoSezione = MyBase.Columns("CodiceTipoSezione")
+            Me.columnCodiceCinghia = MyBase.Columns("CodiceCinghia")
+            Me.columnInterasseCalcolato = MyBase.Columns("InterasseCalcolato")
+            Me.columnLunghezzaPrimitiva = MyBase.Columns("LunghezzaPrimitiva")
+            Me.columnAngoloAlfa = MyBase.Columns("AngoloAlfa")
+            Me.columnRapportoRapportiTrasm = MyBase.Columns("RapportoRapportiTrasm")
+            Me.columnRapportoInterassi = MyBase.Columns("RapportoInterassi")
+            Me.columnPotenzaBaseUNI8980 = MyBase.Columns("PotenzaBaseUNI8980")
+            Me.columnPotenzaAddizionaleUNI8980 = MyBase.Columns("PotenzaAddizionaleUNI8980")
+            Me.columnPotenzaTotale = MyBase.Columns("PotenzaTotale")
+            Me.columnCoeffCL = MyBase.Columns("CoeffCL")
+            Me.columnCoeffCalfa = MyBase.Columns("CoeffCalfa")
+            Me.columnCoeffCLUNI8980 = MyBase.Columns("CoeffCLUNI8980")
+            Me.columnPotenzaEffettiva = MyBase.Columns("PotenzaEffettiva")
+            Me.columnNumeroCinghie = MyBase.Columns("NumeroCinghie")
+            Me.columnPotenzaAddizionaleJalnoto = MyBase.Columns("PotenzaAddizionaleJalnoto")
+            Me.columnAngolo1 = MyBase.Columns("Angolo1")
+            Me.columnAngolo2 = MyBase.Columns("Angolo2")
+            Me.columnTMag1 = MyBase.Columns("TMag1")
+            Me.columnTmin1 = MyBase.Columns("Tmin1")
+            Me.columnTMag2 = MyBase.Columns("TMag2")
+            Me.columnTmin2 = MyBase.Columns("Tmin2")
+            Me.columnTMagMax = MyBase.Columns("TMagMax")
+            Me.columnTMinMax = MyBase.Columns("TMinMax")
+            Me.columnVper = MyBase.Columns("Vper")
+        End Sub
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
@@ -120,7 +494,7 @@ Partial Public Class DataSetCinghie
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Private Sub InitExpressions()
+        Friend Sub InitExpressions()
             Me.PotenzaTotaleColumn.Expression = "PotenzaBaseUNI8980+POtenzaAddizionaleUNI8980"
             Me.PotenzaEffettivaColumn.Expression = "PotenzaTotale*CoeffCL*CoeffCalfa"
             Me.Angolo1Column.Expression = "IIF(Diametro1<Diametro2,Angoloalfa,360-AngoloAlfa)"

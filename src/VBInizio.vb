@@ -54,7 +54,7 @@ Module VBInizio
     ''' An empty message shows "Pronto", and rPauseFlag -1 adds ", attendere...". FRmInizio must
     ''' have a status bar with at least one panel.
     ''' </summary>
-    Public Sub MsgBar(ByRef rsMsg As String, ByRef rPauseFlag As Short)
+    Public Sub MsgBar(ByRef rsMsg As String, Optional ByRef rPauseFlag As Short = 0)
         If Len(rsMsg) = 0 Then
             FRmInizio.BarraStato.Panels(0).Text = "Pronto"
         ElseIf rPauseFlag = -1 Then

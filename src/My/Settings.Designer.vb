@@ -30,4 +30,17 @@ Namespace My
 End Namespace
 
 Namespace My
+    
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
+    Friend Module MySettingsProperty
+        
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
+        Friend ReadOnly Property Settings() As Global.CalcoliMeccanici.My.MySettings
+            Get
+                Return Global.CalcoliMeccanici.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
