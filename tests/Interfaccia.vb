@@ -1,0 +1,118 @@
+Imports System.Reflection
+Imports System.Runtime.ExceptionServices
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The program keeps its data and its forms in shared default instances, so every test runs on
+''' one window thread, on one copy of the built database, opened the way Main opens it.
+''' </summary>
+Friend Module Interfaccia
+    Private Filo As Thread
+    Private Ancora As Control
+    Private Cartella As String
+
+    ''' <summary>Runs the action on the window thread and rethrows what it throws.</summary>
+    Friend Sub Esegui(azione As Action)
+        If Filo Is Nothing Then
+            Dim pronto As New ManualResetEvent(False)
+            Filo = New Thread(Sub()
+                                  Ancora = New Control()
+                                  Ancora.CreateControl()
+                                  pronto.Set()
+                                  Application.Run()
+                              End Sub)
+            Filo.SetApartmentState(ApartmentState.STA)
+            Filo.IsBackground = True
+            Filo.Start()
+            pronto.WaitOne()
+        End If
+        Dim errore As Exception = Nothing
+        Ancora.Invoke(Sub()
+                          Try
+                              azione()
+                          Catch ex As Exception
+                              errore = ex
+                          End Try
+                      End Sub)
+        If errore IsNot Nothing Then ExceptionDispatchInfo.Capture(errore).Throw()
+    End Sub
+
+    ''' <summary>
+    ''' Runs the action while answering every modal window it opens: a message box is noted
+    ''' ("title: text") and closed, any other window is handed to risposta, or closed.
+    ''' </summary>
+    Friend Function Dialoghi(azione As Action, Optional risposta As Action(Of Form) = Nothing) As List(Of String)
+        Dim visti As New List(Of String)
+        Dim orologio As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler orologio.Tick, Sub()
+                                      For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                          If Not f.Modal OrElse Not f.Visible Then Continue For
+                                          Dim testo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                          If testo IsNot Nothing Then
+                                              visti.Add(f.Text & ": " & CStr(testo.GetValue(f)))
+                                              f.Close()
+                                          ElseIf risposta IsNot Nothing Then
+                                              risposta(f)
+                                          Else
+                                              f.Close()
+                                          End If
+                                      Next
+                                  End Sub
+        orologio.Start()
+        Try
+            azione()
+        Finally
+            orologio.Stop()
+        End Try
+        Return visti
+    End Function
+
+    ''' <summary>Lets the window thread handle the messages waiting for it.</summary>
+    Friend Sub Attendi()
+        For i = 1 To 5
+            Application.DoEvents()
+            Thread.Sleep(20)
+        Next
+    End Sub
+
+    ''' <summary>The control of that name, anywhere inside the form.</summary>
+    Friend Function Trova(Of T As Control)(contenitore As Control, nome As String) As T
+        Return CType(contenitore.Controls.Find(nome, True).First(), T)
+    End Function
+
+    ''' <summary>Runs a private handler of a form as the control's event would.</summary>
+    Friend Sub Gestore(oggetto As Object, nome As String, Optional mittente As Object = Nothing)
+        oggetto.GetType().GetMethod(nome, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oggetto, {mittente, EventArgs.Empty})
+    End Sub
+
+    ''' <summary>The folder that holds the tests' copy of the built database.</summary>
+    Friend ReadOnly Property CartellaDati As String
+        Get
+            Return Cartella
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Once: a copy of the built database becomes the program's DataDirectory, then the start
+    ''' of Main runs (decimal separator, ApreDatabase, CaricaDatiCinghie).
+    ''' </summary>
+    Friend Sub Avvia()
+        If Cartella IsNot Nothing Then Return
+        Cartella = IO.Path.Combine(IO.Path.GetTempPath(), "DatiCinghie" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(Cartella)
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DatiCinghie.mdb"), IO.Path.Combine(Cartella, "DatiCinghie.mdb"))
+        Esegui(Sub()
+                   AppDomain.CurrentDomain.SetData("DataDirectory", Cartella)
+                   VBInizio.Separatore_Decimale()
+                   Assert.True(ApreDatabase())
+                   CaricaDatiCinghie()
+               End Sub)
+    End Sub
+
+    ''' <summary>VBInizio's private ApreDatabase, as Main calls it.</summary>
+    Friend Function ApreDatabase() As Boolean
+        Return CBool(GetType(VBInizio).GetMethod("ApreDatabase", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, Nothing))
+    End Function
+End Module
