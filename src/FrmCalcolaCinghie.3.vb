@@ -717,11 +717,12 @@ Partial Public Class FrmCalcolaCinghie
 
     ''' <summary>
     ''' For each section with exactly four checked rows in PotenzaBase, fits C1 to C4 and appends
-    ''' them. Other sections are skipped. The table is not cleared, so a second call adds the same
-    ''' sections again. Always returns True.
+    ''' them. Other sections are skipped. The table is cleared first, so a window opened again does
+    ''' not add the same sections twice. Always returns True.
     ''' </summary>
     Private Function CalcolaCoefficientiCinghie() As Boolean
         Dim TipoCinghia, CodiceTipoSEzione, FiltroSezioni, NomeTipoSezione As String
+        DSCinghie.CoefficientiCUNI8980.Clear()
 
         For Each drSezione As DataSetCinghie.TipoSezioneRow In DSCinghie.TipoSezione
             CodiceTipoSEzione = drSezione("CodiceTipoSezione")

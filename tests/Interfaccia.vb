@@ -111,6 +111,26 @@ Friend Module Interfaccia
                End Sub)
     End Sub
 
+    ''' <summary>
+    ''' After the start, the main window with the belt window inside it, as Main shows them
+    ''' once the splash is passed.
+    ''' </summary>
+    Friend Sub ApreFinestre()
+        Avvia()
+        Esegui(Sub()
+                   If Not Forms.FRmInizio.Visible Then Forms.FRmInizio.Show()
+                   If Not Forms.FrmCalcolaCinghie.Visible Then Gestore(Forms.FRmInizio, "MnuCinghie_Click")
+                   Attendi()
+               End Sub)
+    End Sub
+
+    ''' <summary>The program's default form instances.</summary>
+    Friend ReadOnly Property Forms As CalcoliMeccanici.My.MyProject.MyForms
+        Get
+            Return CalcoliMeccanici.My.MyProject.Forms
+        End Get
+    End Property
+
     ''' <summary>VBInizio's private ApreDatabase, as Main calls it.</summary>
     Friend Function ApreDatabase() As Boolean
         Return CBool(GetType(VBInizio).GetMethod("ApreDatabase", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, Nothing))
