@@ -64,7 +64,6 @@ Partial Class FRmInizio
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(1040, 32)
         Me.Panel1.TabIndex = 6
-        Me.Panel1.Visible = False
         '
         'CmdCinghie
         '
@@ -79,7 +78,6 @@ Partial Class FRmInizio
         Me.CmdCinghie.TabIndex = 5
         Me.CmdCinghie.Text = "Cinghie"
         Me.CmdCinghie.UseVisualStyleBackColor = False
-        Me.CmdCinghie.Visible = False
         '
         'CmdChiudi
         '

@@ -300,6 +300,9 @@ Partial Public Class FrmCalcolaCinghie
         '---non modificare questa riga
         filtro = CStr(GrdRisultatoRaggruppato.Rows(riga).Cells(colonnaNomeTipoSezione).Value)
         '----
+        ' Mono's grid keeps stale rows when the list shrinks below its current row, so the
+        ' current row goes back to the first before the filter changes.
+        BindingContext(DVRisultatiCinghie).Position = 0
         Select Case filtro
             Case "Tutte"
                 DVRisultatiCinghie.RowFilter = Nothing

@@ -873,7 +873,7 @@ Partial Class FrmCalcolaCinghie
         '
         Me.EtiDiametroMaxDC.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.EtiDiametroMaxDC.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.EtiDiametroMaxDC.Location = New System.Drawing.Point(989, 172)
+        Me.EtiDiametroMaxDC.Location = New System.Drawing.Point(989, 142)
         Me.EtiDiametroMaxDC.Name = "EtiDiametroMaxDC"
         Me.EtiDiametroMaxDC.Size = New System.Drawing.Size(53, 22)
         Me.EtiDiametroMaxDC.TabIndex = 56
@@ -883,7 +883,7 @@ Partial Class FrmCalcolaCinghie
         '
         Me.EtiDiametroMaxDM.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.EtiDiametroMaxDM.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.EtiDiametroMaxDM.Location = New System.Drawing.Point(989, 142)
+        Me.EtiDiametroMaxDM.Location = New System.Drawing.Point(989, 172)
         Me.EtiDiametroMaxDM.Name = "EtiDiametroMaxDM"
         Me.EtiDiametroMaxDM.Size = New System.Drawing.Size(53, 22)
         Me.EtiDiametroMaxDM.TabIndex = 55
@@ -893,7 +893,7 @@ Partial Class FrmCalcolaCinghie
         '
         Me.EtiInterasseMassimo.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.EtiInterasseMassimo.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.EtiInterasseMassimo.Location = New System.Drawing.Point(989, 79)
+        Me.EtiInterasseMassimo.Location = New System.Drawing.Point(989, 111)
         Me.EtiInterasseMassimo.Name = "EtiInterasseMassimo"
         Me.EtiInterasseMassimo.Size = New System.Drawing.Size(53, 22)
         Me.EtiInterasseMassimo.TabIndex = 54
@@ -903,7 +903,7 @@ Partial Class FrmCalcolaCinghie
         '
         Me.EtiInterasseMInimo.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.EtiInterasseMInimo.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.EtiInterasseMInimo.Location = New System.Drawing.Point(989, 111)
+        Me.EtiInterasseMInimo.Location = New System.Drawing.Point(989, 79)
         Me.EtiInterasseMInimo.Name = "EtiInterasseMInimo"
         Me.EtiInterasseMInimo.Size = New System.Drawing.Size(53, 22)
         Me.EtiInterasseMInimo.TabIndex = 53
@@ -931,7 +931,6 @@ Partial Class FrmCalcolaCinghie
         'CmdSalva
         '
         Me.CmdSalva.Dock = System.Windows.Forms.DockStyle.Right
-        Me.CmdSalva.Enabled = False
         Me.CmdSalva.Location = New System.Drawing.Point(836, 0)
         Me.CmdSalva.Margin = New System.Windows.Forms.Padding(4)
         Me.CmdSalva.Name = "CmdSalva"
@@ -1411,7 +1410,6 @@ Partial Class FrmCalcolaCinghie
         '
         'MnuPotenze
         '
-        Me.MnuPotenze.Enabled = False
         Me.MnuPotenze.Name = "MnuPotenze"
         Me.MnuPotenze.Size = New System.Drawing.Size(181, 26)
         Me.MnuPotenze.Text = "Potenze"
