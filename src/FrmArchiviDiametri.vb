@@ -37,6 +37,7 @@ Public Class FrmArchiviDiametri
         GrdDiametri.AutoGenerateColumns = False
         DVDiametriPulegge.Table = DSCinghie.Tables("DiametriPulegge")
         GrdDiametri.DataSource = BdsDiametri
+        AddHandler BdsDiametri.ListChanged, AddressOf RigaAggiunta
         Try
             CmbTipoCinghia.ValueMember = "codicetiposezione"
             CmbTipoCinghia.DisplayMember = "nometiposezione"
@@ -86,6 +87,16 @@ Public Class FrmArchiviDiametri
         Finally
             CnCinghie.Close()
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Mono never raises DefaultValuesNeeded, so a row added from the navigator takes the same
+    ''' defaults once the grid shows it.
+    ''' </summary>
+    Private Sub RigaAggiunta(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+            GrdDiametri_DefaultValuesNeeded(GrdDiametri, New DataGridViewRowEventArgs(GrdDiametri.Rows(e.NewIndex)))
+        End If
     End Sub
 
     Private Sub GrdDiametri_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles GrdDiametri.DefaultValuesNeeded

@@ -113,7 +113,6 @@ Partial Class FrmArchiviLunghezze
         '
         Me.CmdSalva.BackColor = System.Drawing.SystemColors.Control
         Me.CmdSalva.Dock = System.Windows.Forms.DockStyle.Left
-        Me.CmdSalva.Enabled = False
         Me.CmdSalva.Location = New System.Drawing.Point(0, 0)
         Me.CmdSalva.Margin = New System.Windows.Forms.Padding(4)
         Me.CmdSalva.Name = "CmdSalva"

@@ -32,12 +32,13 @@ Public Class FrmArchiviLunghezze
 
         DVLunghezzeCinghie.Table = DSCinghie.Tables("LunghezzeCinghie")
 
-        Dim BdsLunghezze As New BindingSource
+        Dim BdsLunghezze As BindingSource = BdsLunghezzeCinghie
         BdsLunghezze.DataSource = DVLunghezzeCinghie
         BdnLunghezzeCinghie.BindingSource = BdsLunghezze
 
         GrdLunghezze.AutoGenerateColumns = False
         GrdLunghezze.DataSource = BdsLunghezze
+        AddHandler BdsLunghezze.ListChanged, AddressOf RigaAggiunta
 
         Try
             CmbTipoCinghia.ValueMember = "codicetiposezione"
@@ -77,7 +78,8 @@ Public Class FrmArchiviLunghezze
 
             Try
                 If DiffLung = 0 Then Exit Sub
-                Dim LPrim As Integer = GrdLunghezze.CurrentCell.Value
+                ' Mono raises CellValidated before it stores the typed value, so the edited text is read.
+                Dim LPrim As Integer = GrdLunghezze.CurrentCell.EditedFormattedValue
 
                 ' Example: offset 25 and pitch 1000 give 1025; a negative offset gives a shorter
                 ' inner length.
@@ -102,6 +104,16 @@ Public Class FrmArchiviLunghezze
             e.ThrowException = False
             e.Cancel = True
             If Not GrdLunghezze.CurrentRow.IsNewRow Then GrdLunghezze.Rows.Remove(GrdLunghezze.CurrentRow)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Mono never raises DefaultValuesNeeded, so a row added from the navigator takes the same
+    ''' defaults once the grid shows it.
+    ''' </summary>
+    Private Sub RigaAggiunta(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+            GrdLunghezze_DefaultValuesNeeded(GrdLunghezze, New DataGridViewRowEventArgs(GrdLunghezze.Rows(e.NewIndex)))
         End If
     End Sub
 

@@ -5,9 +5,10 @@ Public Class AvvioTest
     Public Sub AvvioLeggeLArchivioEMostraLaPresentazione()
         Avvia()
         Assert.Equal(13, DSCinghie.TipoSezione.Count)
-        Assert.Equal(607, DSCinghie.LunghezzeCinghie.Count)
-        Assert.Equal(407, DSCinghie.DiametriPulegge.Count)
-        Assert.Equal(52, DSCinghie.PotenzaBase.Count)
+        ' Every section has its lengths, diameters and base powers (other tests change some rows).
+        For Each tabella In {"LunghezzeCinghie", "DiametriPulegge", "PotenzaBase"}
+            Assert.Equal(13, DSCinghie.Tables(tabella).DefaultView.ToTable(True, "CodiceTipoSezione").Rows.Count)
+        Next
         Dim versione As String = ""
         Esegui(Sub() Dialoghi(Sub() Forms.FRMAvvioCalcoli.ShowDialog(),
                               Sub(f)

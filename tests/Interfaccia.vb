@@ -41,20 +41,25 @@ Friend Module Interfaccia
 
     ''' <summary>
     ''' Runs the action while answering every modal window it opens: a message box is noted
-    ''' ("title: text") and closed, any other window is handed to risposta, or closed.
+    ''' ("title: text") and answered with the button named, else its last, any other window is handed to risposta, or closed.
     ''' </summary>
-    Friend Function Dialoghi(azione As Action, Optional risposta As Action(Of Form) = Nothing) As List(Of String)
+    Friend Function Dialoghi(azione As Action, Optional risposta As Action(Of Form) = Nothing, Optional pulsante As String = Nothing) As List(Of String)
         Dim visti As New List(Of String)
+        Dim inCorso As New HashSet(Of Form)
         Dim orologio As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler orologio.Tick, Sub()
                                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                          If Not f.Modal OrElse Not f.Visible Then Continue For
+                                          If Not f.Modal OrElse Not f.Visible OrElse inCorso.Contains(f) Then Continue For
                                           Dim testo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                           If testo IsNot Nothing Then
                                               visti.Add(f.Text & ": " & CStr(testo.GetValue(f)))
-                                              f.Close()
+                                              ' The button named answers, else the last: OK, No or Cancel.
+                                              Dim pulsanti = f.Controls.OfType(Of Button)()
+                                              If pulsante Is Nothing Then pulsanti.Last().PerformClick() Else pulsanti.First(Function(b) b.Text = pulsante).PerformClick()
                                           ElseIf risposta IsNot Nothing Then
-                                              risposta(f)
+                                              inCorso.Add(f)
+                                              ' Posted, so that the clock goes on answering what the answer opens.
+                                              Ancora.BeginInvoke(Sub() risposta(f))
                                           Else
                                               f.Close()
                                           End If

@@ -1,0 +1,140 @@
+''' <summary>Jobs 6 to 9: the archive windows of the belt window's Archivi menu.</summary>
+Public Class ArchiviTest
+
+    ''' <summary>Opens the window from the Archivi menu and works in it; returns its messages.</summary>
+    Private Shared Function Apre(voce As ToolStripMenuItem, azioni As Action(Of Form), Optional pulsante As String = Nothing) As List(Of String)
+        Dim messaggi As List(Of String) = Nothing
+        Esegui(Sub() messaggi = Dialoghi(Sub() Gestore(Forms.FrmCalcolaCinghie, "ApreArchivi_Click", voce),
+                                         Sub(f)
+                                             Try
+                                                 azioni(f)
+                                             Finally
+                                                 f.Close()
+                                             End Try
+                                         End Sub, pulsante))
+        Return messaggi
+    End Function
+
+    ''' <summary>Types into a cell and leaves it, as a user does.</summary>
+    Private Shared Sub Digita(griglia As DataGridView, colonna As String, riga As Integer, testo As String)
+        griglia.CurrentCell = griglia(colonna, riga)
+        griglia.BeginEdit(True)
+        griglia.EditingControl.Text = testo
+        griglia.CurrentCell = griglia(0, riga)
+        Attendi()
+    End Sub
+
+    ''' <summary>The table as the next start reads it, through the program's own adapter.</summary>
+    Private Shared Function Riletta(adattatore As Object, tabella As String) As DataTable
+        Dim letto As New DataSetCinghie()
+        Esegui(Sub() adattatore.Fill(letto, tabella))
+        Return letto.Tables(tabella)
+    End Function
+
+    ''' <summary>Dark pixels in the leftmost column of the drawing that has any.</summary>
+    Private Shared Function LatoSinistro(disegno As Bitmap) As Integer
+        For x = 0 To disegno.Width - 1
+            Dim scuri = Enumerable.Range(0, disegno.Height).Count(Function(y) disegno.GetPixel(x, y).A > 0 AndAlso disegno.GetPixel(x, y).GetBrightness() < 0.5)
+            If scuri > 0 Then Return scuri
+        Next
+        Return 0
+    End Function
+
+    <Fact>
+    Public Sub SezioniMostranoDatiAreaEDisegno()
+        ApreFinestre()
+        Dim visti As New Dictionary(Of String, String)
+        Dim lati As New Dictionary(Of String, Integer)
+        For Each strette In {False, True}
+            Esegui(Sub() If strette Then Forms.FRmInizio.OpzStrette.Checked = True Else Forms.FRmInizio.OpzClassiche.Checked = True)
+            Apre(Forms.FrmCalcolaCinghie.Mnusezioni,
+                 Sub(f)
+                     Dim scelta = Trova(Of ComboBox)(f, "CmbTipoCinghia")
+                     For i = 0 To scelta.Items.Count - 1
+                         scelta.SelectedIndex = i
+                         Dim codice = CStr(scelta.SelectedValue)
+                         Assert.Equal(AreaCinghia(codice).ToString("N2"), Trova(Of Label)(f, "EtiArea").Text)
+                         visti(codice) = Trova(Of Label)(f, "EtiAltezza").Text
+                         lati(codice) = LatoSinistro(CType(Trova(Of Label)(f, "EtiGraficoSezione").Image, Bitmap))
+                     Next
+                 End Sub)
+        Next
+        Esegui(Sub() Forms.FRmInizio.OpzClassiche.Checked = True)
+        Assert.Equal(13, visti.Count)
+        Assert.Equal("8", visti("TRAA"))
+        ' The trapezoid's sides slope, while the V profile has straight sides at its widest part.
+        Assert.InRange(lati("TRAB"), 1, 8)
+        Assert.InRange(lati("TS5V"), 12, 200)
+    End Sub
+
+    <Fact>
+    Public Sub LunghezzeSiAggiungonoModificanoECancellanoNellArchivio()
+        ApreFinestre()
+        Dim domande = Apre(Forms.FrmCalcolaCinghie.MnuLunghezze,
+             Sub(f)
+                 Dim griglia = Trova(Of DataGridView)(f, "GrdLunghezze")
+                 Trova(Of ComboBox)(f, "CmbTipoCinghia").SelectedValue = "TRAA"
+                 Attendi()
+                 Assert.Equal(101, griglia.Rows.Cast(Of DataGridViewRow).Count(Function(r) r.DataBoundItem IsNot Nothing))
+                 Assert.All(griglia.Rows.Cast(Of DataGridViewRow).Where(Function(r) r.DataBoundItem IsNot Nothing), Sub(r) Assert.Equal("TRAA", r.Cells("CodiceTipoSezione").Value))
+
+                 ' Edit the first pitch length: the inner length follows, A's offset being -33.
+                 Digita(griglia, "LunghezzaPrim", 0, "545")
+                 Assert.Equal(512, CInt(griglia("LunghezzaIntEst", 0).Value))
+                 ' A new row from the navigator takes the section.
+                 Trova(Of BindingNavigator)(f, "BdnLunghezzeCinghie").AddNewItem.PerformClick()
+                 Attendi()
+                 Dim nuova = griglia.Rows.Cast(Of DataGridViewRow).Last(Function(r) r.DataBoundItem IsNot Nothing).Index
+                 Assert.Equal("A", griglia("NomeTipoSezione", nuova).Value)
+                 Digita(griglia, "LunghezzaPrim", nuova, "3001")
+                 Assert.Equal(2968, CInt(griglia("LunghezzaIntEst", nuova).Value))
+                 ' The last length of A goes.
+                 griglia.CurrentCell = griglia(0, griglia.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(If(r.Cells("LunghezzaPrim").Value, 0)) = 3081).Index)
+                 Trova(Of BindingNavigator)(f, "BdnLunghezzeCinghie").DeleteItem.PerformClick()
+                 Trova(Of Button)(f, "CmdSalva").PerformClick()
+                 Attendi()
+
+                 ' A value of the wrong type asks what to do with it; Yes goes back to editing it.
+                 Digita(griglia, "LunghezzaPrim", 1, "abc")
+                 Assert.True(griglia.IsCurrentCellInEditMode)
+                 griglia.CancelEdit()
+             End Sub, "Yes")
+        Esegui(Sub() DSCinghie.LunghezzeCinghie.RejectChanges())
+        Assert.Contains("Si è verificato un errore di compatibilità dei dati immessi", Assert.Single(domande))
+        Dim salvate = Riletta(DaLunghezzeCinghie, "LunghezzeCinghie")
+        Assert.Equal(512, CInt(salvate.Select("CodiceTipoSezione = 'TRAA' AND LunghezzaPrim = 545")(0)("LunghezzaIntEst")))
+        Assert.Equal("A", salvate.Select("CodiceTipoSezione = 'TRAA' AND LunghezzaPrim = 3001")(0)("NomeTipoSezione"))
+        Assert.Empty(salvate.Select("CodiceTipoSezione = 'TRAA' AND LunghezzaPrim = 3081"))
+        Assert.Empty(salvate.Select("CodiceTipoSezione = 'TRAA' AND LunghezzaPrim = 541"))
+    End Sub
+
+    <Fact>
+    Public Sub DiametriFiltratiAggiuntiESalvati()
+        ApreFinestre()
+        ' Nothing left unsaved by the other windows.
+        Esegui(Sub() DSCinghie.AcceptChanges())
+        Dim contati As New List(Of Integer)
+        Dim messaggi = Apre(Forms.FrmCalcolaCinghie.MnuDiametri,
+             Sub(f)
+                 Dim griglia = Trova(Of DataGridView)(f, "GrdDiametri")
+                 Trova(Of ComboBox)(f, "CmbTipoCinghia").SelectedValue = "TRAB"
+                 For Each opzione In {"OpzRaccomandati1", "OpzRaccomandati2", "OpzRaccomandatiTutti"}
+                     Trova(Of RadioButton)(f, opzione).Checked = True
+                     Attendi()
+                     contati.Add(griglia.Rows.Cast(Of DataGridViewRow).Count(Function(r) r.DataBoundItem IsNot Nothing))
+                 Next
+                 Trova(Of Button)(f, "CmdSalva").PerformClick()
+
+                 Trova(Of BindingNavigator)(f, "BdnDiametri").AddNewItem.PerformClick()
+                 Attendi()
+                 Dim nuova = griglia.Rows.Cast(Of DataGridViewRow).Last(Function(r) r.DataBoundItem IsNot Nothing).Index
+                 Digita(griglia, "Diametro", nuova, "285")
+                 Trova(Of Button)(f, "CmdSalva").PerformClick()
+             End Sub)
+        Assert.Equal({9, 8, 17}, contati)
+        Assert.Equal({"Attenzione: Nessun dato da memorizzare"}, messaggi)
+        Dim salvata = Riletta(DaDiametriPulegge, "DiametriPulegge").Select("CodiceTipoSezione = 'TRAB' AND Diametri = 285")
+        Assert.Equal("B", Assert.Single(salvata)("TipoCinghia"))
+        Assert.Equal("2", salvata(0)("Raccomandato"))
+    End Sub
+End Class
