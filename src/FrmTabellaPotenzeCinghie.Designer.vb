@@ -455,7 +455,6 @@ Partial Class FrmTabellaPotenzeCinghie
         '
         'GrdCoefficienti8980
         '
-        Me.GrdCoefficienti8980.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCellsExceptHeader
         Me.GrdCoefficienti8980.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.GrdCoefficienti8980.Location = New System.Drawing.Point(7, 301)
         Me.GrdCoefficienti8980.Margin = New System.Windows.Forms.Padding(4)

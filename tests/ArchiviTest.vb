@@ -137,4 +137,59 @@ Public Class ArchiviTest
         Assert.Equal("B", Assert.Single(salvata)("TipoCinghia"))
         Assert.Equal("2", salvata(0)("Raccomandato"))
     End Sub
+
+    <Fact>
+    Public Sub PotenzeCalcolateModificateERicalcolate()
+        ApreFinestre()
+        Dim coefficienti = DSCinghie.CoefficientiCUNI8980.Select("CodiceSezione = 'TRAB'")(0)
+        Dim aggiunti As Integer
+        Dim messaggi = Apre(Forms.FrmCalcolaCinghie.MnuPotenze,
+             Sub(f)
+                 Trova(Of ComboBox)(f, "CmbTipoCinghia").SelectedValue = "TRAB"
+                 Attendi()
+                 Dim potenze = Trova(Of DataGridView)(f, "GrdPotenze")
+                 Dim base = CType(potenze.DataSource, DataTable)
+                 ' Rows from 200 rpm in steps of 100, a column per pulley diameter of B.
+                 Assert.Equal(200, CInt(base.Rows(0)(0)))
+                 Dim attesa = CalcolaPotenzaBaseUNI8980({0D, coefficienti("C1"), coefficienti("C2"), coefficienti("C3"), coefficienti("C4")}, 1200, 160)
+                 Assert.Equal(Math.Round(attesa, 2), CSng(base.Select("Diametro = 1200")(0)("160")), 2)
+                 Trova(Of RadioButton)(f, "OpzPotenzaAddizionale").Checked = True
+                 Assert.Equal(11, CType(potenze.DataSource, DataTable).Columns.Count)
+                 Assert.True(CSng(CType(potenze.DataSource, DataTable).Rows(5)("10")) > 0)
+
+                 ' The four rows of B give B's coefficients again, and the check table.
+                 Dim schede = Trova(Of TabControl)(f, "TabControl1")
+                 schede.SelectedIndex = 1
+                 Attendi()
+                 Trova(Of ComboBox)(f, "CmbTipoSezione").SelectedValue = "TRAB"
+                 Dim calcola = Trova(Of Button)(f, "CmdCalcolaCoefficienti")
+                 aggiunti = DSCinghie.CoefficientiCinghie.Count
+                 calcola.PerformClick()
+                 Dim nuovi = DSCinghie.CoefficientiCinghie(DSCinghie.CoefficientiCinghie.Count - 1)
+                 Assert.Equal("TRAB", nuovi("CodiceSezione"))
+                 Assert.InRange(CDbl(nuovi("C1")) / CDbl(coefficienti("C1")), 0.999, 1.001)
+                 Assert.InRange(CDbl(nuovi("C4")) / CDbl(coefficienti("C4")), 0.999, 1.001)
+                 Assert.NotEmpty(CType(Trova(Of DataGridView)(f, "GrdPotenzaControlla").DataSource, DataTable).Rows)
+                 aggiunti = DSCinghie.CoefficientiCinghie.Count - aggiunti
+
+                 ' Three rows are too few; five ticked rows are too many.
+                 Dim righe = DSCinghie.PotenzaBase.Select("CodiceTipoSezione = 'TRAB'")
+                 righe(3).Delete()
+                 calcola.PerformClick()
+                 DSCinghie.PotenzaBase.RejectChanges()
+                 DSCinghie.PotenzaBase.Rows.Add(True, "TRAB", 700, 200, 3.0F)
+                 calcola.PerformClick()
+                 DSCinghie.PotenzaBase.RejectChanges()
+
+                 ' A base power typed in the grid goes to the archive.
+                 Dim griglia = Trova(Of DataGridView)(f, "GrdPotenzaBase")
+                 Digita(griglia, "PotenzaBaseDataGridViewTextBoxColumn", 0, "2")
+                 griglia.CurrentCell = griglia(0, 1)
+                 Trova(Of Button)(f, "CmdSalva").PerformClick()
+             End Sub)
+        Assert.Equal(1, aggiunti)
+        Assert.Equal({"Attenzione: Bisogna inserire almeno 4 serie di dati ", "Attenzione: Bisogna scegliere 4 serie di dati "}, messaggi)
+        Dim salvate = Riletta(DaPotenzaBase, "PotenzaBase").Select("CodiceTipoSezione = 'TRAB' AND PotenzaBase = 2")
+        Assert.Single(salvate)
+    End Sub
 End Class

@@ -46,6 +46,7 @@ Friend Module Interfaccia
     Friend Function Dialoghi(azione As Action, Optional risposta As Action(Of Form) = Nothing, Optional pulsante As String = Nothing) As List(Of String)
         Dim visti As New List(Of String)
         Dim inCorso As New HashSet(Of Form)
+        Dim errore As Exception = Nothing
         Dim orologio As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler orologio.Tick, Sub()
                                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
@@ -59,7 +60,14 @@ Friend Module Interfaccia
                                           ElseIf risposta IsNot Nothing Then
                                               inCorso.Add(f)
                                               ' Posted, so that the clock goes on answering what the answer opens.
-                                              Ancora.BeginInvoke(Sub() risposta(f))
+                                              Ancora.BeginInvoke(Sub()
+                                                                     Try
+                                                                         risposta(f)
+                                                                     Catch ex As Exception
+                                                                         If errore Is Nothing Then errore = ex
+                                                                         f.Close()
+                                                                     End Try
+                                                                 End Sub)
                                           Else
                                               f.Close()
                                           End If
@@ -71,6 +79,7 @@ Friend Module Interfaccia
         Finally
             orologio.Stop()
         End Try
+        If errore IsNot Nothing Then ExceptionDispatchInfo.Capture(errore).Throw()
         Return visti
     End Function
 
