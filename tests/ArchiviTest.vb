@@ -2,9 +2,9 @@
 Public Class ArchiviTest
 
     ''' <summary>Opens the window from the Archivi menu and works in it; returns its messages.</summary>
-    Private Shared Function Apre(voce As ToolStripMenuItem, azioni As Action(Of Form), Optional pulsante As String = Nothing) As List(Of String)
+    Private Shared Function Apre(voce As String, azioni As Action(Of Form), Optional pulsante As String = Nothing) As List(Of String)
         Dim messaggi As List(Of String) = Nothing
-        Esegui(Sub() messaggi = Dialoghi(Sub() Gestore(Forms.FrmCalcolaCinghie, "ApreArchivi_Click", voce),
+        Esegui(Sub() messaggi = Dialoghi(Sub() Gestore(Forms.FrmCalcolaCinghie, "ApreArchivi_Click", Membro(Forms.FrmCalcolaCinghie, voce)),
                                          Sub(f)
                                              Try
                                                  azioni(f)
@@ -47,7 +47,7 @@ Public Class ArchiviTest
         Dim lati As New Dictionary(Of String, Integer)
         For Each strette In {False, True}
             Esegui(Sub() If strette Then Forms.FRmInizio.OpzStrette.Checked = True Else Forms.FRmInizio.OpzClassiche.Checked = True)
-            Apre(Forms.FrmCalcolaCinghie.Mnusezioni,
+            Apre("Mnusezioni",
                  Sub(f)
                      Dim scelta = Trova(Of ComboBox)(f, "CmbTipoCinghia")
                      For i = 0 To scelta.Items.Count - 1
@@ -70,7 +70,7 @@ Public Class ArchiviTest
     <Fact>
     Public Sub LunghezzeSiAggiungonoModificanoECancellanoNellArchivio()
         ApreFinestre()
-        Dim domande = Apre(Forms.FrmCalcolaCinghie.MnuLunghezze,
+        Dim domande = Apre("MnuLunghezze",
              Sub(f)
                  Dim griglia = Trova(Of DataGridView)(f, "GrdLunghezze")
                  Trova(Of ComboBox)(f, "CmbTipoCinghia").SelectedValue = "TRAA"
@@ -114,7 +114,7 @@ Public Class ArchiviTest
         ' Nothing left unsaved by the other windows.
         Esegui(Sub() DSCinghie.AcceptChanges())
         Dim contati As New List(Of Integer)
-        Dim messaggi = Apre(Forms.FrmCalcolaCinghie.MnuDiametri,
+        Dim messaggi = Apre("MnuDiametri",
              Sub(f)
                  Dim griglia = Trova(Of DataGridView)(f, "GrdDiametri")
                  Trova(Of ComboBox)(f, "CmbTipoCinghia").SelectedValue = "TRAB"
@@ -143,7 +143,7 @@ Public Class ArchiviTest
         ApreFinestre()
         Dim coefficienti = DSCinghie.CoefficientiCUNI8980.Select("CodiceSezione = 'TRAB'")(0)
         Dim aggiunti As Integer
-        Dim messaggi = Apre(Forms.FrmCalcolaCinghie.MnuPotenze,
+        Dim messaggi = Apre("MnuPotenze",
              Sub(f)
                  Trova(Of ComboBox)(f, "CmbTipoCinghia").SelectedValue = "TRAB"
                  Attendi()

@@ -101,6 +101,11 @@ Friend Module Interfaccia
         oggetto.GetType().GetMethod(nome, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oggetto, {mittente, EventArgs.Empty})
     End Sub
 
+    ''' <summary>A control or menu item of a form, by name.</summary>
+    Friend Function Membro(oggetto As Object, nome As String) As Object
+        Return oggetto.GetType().GetProperty(nome, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(oggetto)
+    End Function
+
     ''' <summary>The folder that holds the tests' copy of the built database.</summary>
     Friend ReadOnly Property CartellaDati As String
         Get
