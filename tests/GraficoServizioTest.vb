@@ -2,8 +2,9 @@
 Public Class GraficoServizioTest
 
     ''' <summary>Opens the window from the belt window's button and works in it.</summary>
-    Private Shared Sub Apre(pulsante As String, azioni As Action(Of Form))
-        Esegui(Sub() Dialoghi(Sub() Gestore(Forms.FrmCalcolaCinghie, "ApreArchivi_Click", Membro(Forms.FrmCalcolaCinghie, pulsante)),
+    Private Shared Function Apre(pulsante As String, azioni As Action(Of Form)) As List(Of String)
+        Dim messaggi As List(Of String) = Nothing
+        Esegui(Sub() messaggi = Dialoghi(Sub() Gestore(Forms.FrmCalcolaCinghie, "ApreArchivi_Click", Membro(Forms.FrmCalcolaCinghie, pulsante)),
                               Sub(f)
                                   Try
                                       azioni(f)
@@ -11,7 +12,8 @@ Public Class GraficoServizioTest
                                       f.Close()
                                   End Try
                               End Sub))
-    End Sub
+        Return messaggi
+    End Function
 
     <Fact>
     Public Sub IlDiagrammaIndicaLaSezioneDelPuntoDiLavoro()
@@ -25,9 +27,10 @@ Public Class GraficoServizioTest
                        Trova(Of RadioButton)(inizio, famiglia).Checked = True
                        Forms.FrmCalcolaCinghie.CmdProva.PerformClick()
                    End Sub)
-            Apre("CmdSCegliTipo",
+            Dim messaggi = Apre("CmdSCegliTipo",
                  Sub(f)
                      If TypeOf f Is PrintPreviewDialog Then
+                         CType(f, PrintPreviewDialog).PrintPreviewControl.Refresh()
                          anteprima = True
                          Return
                      End If
@@ -45,6 +48,8 @@ Public Class GraficoServizioTest
                      zone.Add(nome.Text)
                      If famiglia = "OpzClassiche" Then Trova(Of Button)(f, "Button1").PerformClick()
                  End Sub)
+            ' The print preview needs a printer: CUPS with a queue, as .ci/run sets up.
+            Assert.Empty(messaggi)
         Next
         Esegui(Sub() Forms.FRmInizio.OpzClassiche.Checked = True)
         Assert.Equal({"C", "A", "SPA", "SPZ", "5V", "3V"}, zone)
