@@ -40,11 +40,9 @@ Module VBCalcoliMeccanici
 
         Dim numrecordsTotali As DataRow
 
-        ' Only section types with more than one result get a row, so these counts need not add up
-        ' to the "Tutte" total.
+        ' Every section type with a result gets a row, so these counts add up to the "Tutte" total.
         Dim Raggruppo = From Number In DSCinghie.RisultatiCinghia _
         Group By Key = Number.NomeTipoSezione Into Group _
-        Where Group.Count() > 1 _
         Select NomeTipoSezione = Key, numbersCount = Group.Count()
 
         Dim RisultatoDr As DataRow

@@ -66,10 +66,14 @@ Public Class CinghieTest
                    Assert.True(CSng(riga("TMagMax")) > CSng(riga("TMinMax")))
                    Assert.InRange(CSng(riga("Vper")), riga.Diametro1 * 1200 / 19108 - 0.01, riga.Diametro1 * 1200 / 19108 + 0.01)
 
-                   ' The grouped grid: a row per section with more than one drive, then "Tutte".
+                   ' The grouped grid: a row per section, then "Tutte"; at 850 mm D has one drive.
+                   Scrive(cinghie.TxtInterasse, "850")
                    Dim gruppi = DSCinghie.RisultatoRaggruppato.Rows.Cast(Of DataRow)().ToList()
                    Assert.Equal("Tutte", gruppi.Last()("NomeSezione"))
                    Assert.Equal(DSCinghie.RisultatiCinghia.Count, CInt(gruppi.Last()("Numero")))
+                   Assert.Equal(CInt(gruppi.Last()("Numero")), gruppi.Take(gruppi.Count - 1).Sum(Function(g) CInt(g("Numero"))))
+                   Scrive(cinghie.TxtInterasse, "900")
+                   gruppi = DSCinghie.RisultatoRaggruppato.Rows.Cast(Of DataRow)().ToList()
                    Dim primo = gruppi.First()
                    cinghie.GrdRisultatoRaggruppato.CurrentCell = cinghie.GrdRisultatoRaggruppato(0, 0)
                    cinghie.GrdRisultatoRaggruppato.CurrentCell = cinghie.GrdRisultatoRaggruppato(0, gruppi.Count - 1)
