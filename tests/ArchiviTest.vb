@@ -1,20 +1,6 @@
 ''' <summary>Jobs 6 to 9: the archive windows of the belt window's Archivi menu.</summary>
 Public Class ArchiviTest
 
-    ''' <summary>Opens the window from the Archivi menu and works in it; returns its messages.</summary>
-    Private Shared Function Apre(voce As String, azioni As Action(Of Form), Optional pulsante As String = Nothing) As List(Of String)
-        Dim messaggi As List(Of String) = Nothing
-        Esegui(Sub() messaggi = Dialoghi(Sub() Gestore(Forms.FrmCalcolaCinghie, "ApreArchivi_Click", Membro(Forms.FrmCalcolaCinghie, voce)),
-                                         Sub(f)
-                                             Try
-                                                 azioni(f)
-                                             Finally
-                                                 f.Close()
-                                             End Try
-                                         End Sub, pulsante))
-        Return messaggi
-    End Function
-
     ''' <summary>Types into a cell and leaves it, as a user does.</summary>
     Private Shared Sub Digita(griglia As DataGridView, colonna As String, riga As Integer, testo As String)
         griglia.CurrentCell = griglia(colonna, riga)
@@ -47,7 +33,7 @@ Public Class ArchiviTest
         Dim lati As New Dictionary(Of String, Integer)
         For Each strette In {False, True}
             Esegui(Sub() If strette Then Forms.FRmInizio.OpzStrette.Checked = True Else Forms.FRmInizio.OpzClassiche.Checked = True)
-            Apre("Mnusezioni",
+            ApreDaCinghie("Mnusezioni",
                  Sub(f)
                      Dim scelta = Trova(Of ComboBox)(f, "CmbTipoCinghia")
                      For i = 0 To scelta.Items.Count - 1
@@ -70,7 +56,7 @@ Public Class ArchiviTest
     <Fact>
     Public Sub LunghezzeSiAggiungonoModificanoECancellanoNellArchivio()
         ApreFinestre()
-        Dim domande = Apre("MnuLunghezze",
+        Dim domande = ApreDaCinghie("MnuLunghezze",
              Sub(f)
                  Dim griglia = Trova(Of DataGridView)(f, "GrdLunghezze")
                  Trova(Of ComboBox)(f, "CmbTipoCinghia").SelectedValue = "TRAA"
@@ -114,7 +100,7 @@ Public Class ArchiviTest
         ' Nothing left unsaved by the other windows.
         Esegui(Sub() DSCinghie.AcceptChanges())
         Dim contati As New List(Of Integer)
-        Dim messaggi = Apre("MnuDiametri",
+        Dim messaggi = ApreDaCinghie("MnuDiametri",
              Sub(f)
                  Dim griglia = Trova(Of DataGridView)(f, "GrdDiametri")
                  Trova(Of ComboBox)(f, "CmbTipoCinghia").SelectedValue = "TRAB"
@@ -143,7 +129,7 @@ Public Class ArchiviTest
         ApreFinestre()
         Dim coefficienti = DSCinghie.CoefficientiCUNI8980.Select("CodiceSezione = 'TRAB'")(0)
         Dim aggiunti As Integer
-        Dim messaggi = Apre("MnuPotenze",
+        Dim messaggi = ApreDaCinghie("MnuPotenze",
              Sub(f)
                  Trova(Of ComboBox)(f, "CmbTipoCinghia").SelectedValue = "TRAB"
                  Attendi()

@@ -153,13 +153,12 @@ Public Class CinghieTest
     Public Sub CoefficientiDellaFamigliaScelta()
         ApreFinestre()
         Dim righe As New List(Of String)
-        Esegui(Sub() Dialoghi(Sub() Gestore(Forms.FrmCalcolaCinghie, "ApreArchivi_Click", Forms.FrmCalcolaCinghie.MnuCoefficienti),
-                              Sub(f)
-                                  For Each r As DataGridViewRow In Trova(Of DataGridView)(f, "GrdCoefficienti8980").Rows
-                                      righe.Add(CStr(r.Cells("NomeSezione").Value))
-                                  Next
-                                  f.Close()
-                              End Sub))
+        ApreDaCinghie("MnuCoefficienti",
+                      Sub(f)
+                          For Each r As DataGridViewRow In Trova(Of DataGridView)(f, "GrdCoefficienti8980").Rows
+                              righe.Add(CStr(r.Cells("NomeSezione").Value))
+                          Next
+                      End Sub)
         Assert.Equal({"Z", "A", "B", "C", "D", "E"}, righe)
     End Sub
 End Class

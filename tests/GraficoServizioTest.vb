@@ -1,20 +1,6 @@
 ''' <summary>Jobs 11 and 12: the belt type chart and the service factor.</summary>
 Public Class GraficoServizioTest
 
-    ''' <summary>Opens the window from the belt window's button and works in it.</summary>
-    Private Shared Function Apre(pulsante As String, azioni As Action(Of Form)) As List(Of String)
-        Dim messaggi As List(Of String) = Nothing
-        Esegui(Sub() messaggi = Dialoghi(Sub() Gestore(Forms.FrmCalcolaCinghie, "ApreArchivi_Click", Membro(Forms.FrmCalcolaCinghie, pulsante)),
-                              Sub(f)
-                                  Try
-                                      azioni(f)
-                                  Finally
-                                      f.Close()
-                                  End Try
-                              End Sub))
-        Return messaggi
-    End Function
-
     <Fact>
     Public Sub IlDiagrammaIndicaLaSezioneDelPuntoDiLavoro()
         ApreFinestre()
@@ -27,7 +13,7 @@ Public Class GraficoServizioTest
                        Trova(Of RadioButton)(inizio, famiglia).Checked = True
                        Forms.FrmCalcolaCinghie.CmdProva.PerformClick()
                    End Sub)
-            Dim messaggi = Apre("CmdSCegliTipo",
+            Dim messaggi = ApreDaCinghie("CmdSCegliTipo",
                  Sub(f)
                      If TypeOf f Is PrintPreviewDialog Then
                          CType(f, PrintPreviewDialog).PrintPreviewControl.Refresh()
@@ -61,7 +47,7 @@ Public Class GraficoServizioTest
         ApreFinestre()
         Dim fattori As New List(Of String)
         Dim spiegazione As String = ""
-        Apre("CmdApriServizio",
+        ApreDaCinghie("CmdApriServizio",
              Sub(f)
                  Dim scegli = Sub(nome As String, indice As Integer)
                                   Dim scelta = Trova(Of ComboBox)(f, nome)

@@ -83,6 +83,23 @@ Friend Module Interfaccia
         Return visti
     End Function
 
+    ''' <summary>
+    ''' Opens a window from the belt window's menu item or button of that name, as its click does,
+    ''' works in it and closes it; returns the messages shown meanwhile.
+    ''' </summary>
+    Friend Function ApreDaCinghie(voce As String, azioni As Action(Of Form), Optional pulsante As String = Nothing) As List(Of String)
+        Dim messaggi As List(Of String) = Nothing
+        Esegui(Sub() messaggi = Dialoghi(Sub() Gestore(Forms.FrmCalcolaCinghie, "ApreArchivi_Click", Membro(Forms.FrmCalcolaCinghie, voce)),
+                                         Sub(f)
+                                             Try
+                                                 azioni(f)
+                                             Finally
+                                                 f.Close()
+                                             End Try
+                                         End Sub, pulsante))
+        Return messaggi
+    End Function
+
     ''' <summary>Lets the window thread handle the messages waiting for it.</summary>
     Friend Sub Attendi()
         For i = 1 To 5
