@@ -587,13 +587,13 @@ Partial Public Class FrmCalcolaCinghie
 
                                         ' This is the relative deviation of the achieved ratio
                                         ' D2/D1 from the requested one, as a fraction: 250/100
-                                        ' against 2.4 gives 0.0417. DeltaPercNG is compared to it
-                                        ' without dividing by 100.
+                                        ' against 2.4 gives 0.0417. DeltaPercNG is a percentage,
+                                        ' so it is divided by 100 before the comparison.
                                         dP = Math.Abs((DiamPiccoloInizialeRidotto - RapportoTrasmissione) / RapportoTrasmissione)
 
                                         ' With DeltaPercNG at 0 (empty or unreadable field), no
                                         ' candidate passes and no rows are added.
-                                        If dP < DeltaPercNG Then
+                                        If dP < DeltaPercNG / 100 Then
 
                                             Dim T1max As Single
                                             Dim T1min As Single

@@ -66,6 +66,15 @@ Public Class CinghieTest
                    Assert.True(CSng(riga("TMagMax")) > CSng(riga("TMinMax")))
                    Assert.InRange(CSng(riga("Vper")), riga.Diametro1 * 1200 / 19108 - 0.01, riga.Diametro1 * 1200 / 19108 + 0.01)
 
+                   ' The ratio tolerance is in %: at 1 % every D2/D1 lies within 1 % of 2, at 5 % more drives fit.
+                   Assert.All(DSCinghie.RisultatiCinghia, Sub(r) Assert.InRange(r.RapportoTrasmCalcolato, 1.98, 2.02))
+                   Dim entroUno = DSCinghie.RisultatiCinghia.Count
+                   Scrive(cinghie.TxtPercRappTrasm, "5")
+                   cinghie.CmdCalcola.PerformClick()
+                   Assert.True(DSCinghie.RisultatiCinghia.Count > entroUno)
+                   Scrive(cinghie.TxtPercRappTrasm, "1")
+                   cinghie.CmdCalcola.PerformClick()
+
                    ' The grouped grid: a row per section, then "Tutte"; at 850 mm D has one drive.
                    Scrive(cinghie.TxtInterasse, "850")
                    Dim gruppi = DSCinghie.RisultatoRaggruppato.Rows.Cast(Of DataRow)().ToList()
