@@ -9,6 +9,10 @@ Partial Public Class FrmCalcolaCinghie
     ''' if loading fails.
     ''' </summary>
     Private Sub FrmCalcolaCinghie_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+        ' Mono ignores StartPosition for MDI children, whose maximized MDI area has no size yet
+        ' here: centred on the screen's working area, not past the MDI area's left/top edge.
+        Dim Area = Screen.FromControl(Me).WorkingArea.Size
+        If IsMdiChild Then Location = New Point(Max(0, (Area.Width - Width) \ 2), Max(0, (Area.Height - Height) \ 2))
         Try
             ' Labels and grid share one DataView, so the labels always show the row currently
             ' selected in GrdRisultati.

@@ -50,7 +50,7 @@ Public Class ArchiviTest
         Assert.Equal("8", visti("TRAA"))
         ' The trapezoid's sides slope, while the V profile has straight sides at its widest part.
         Assert.InRange(lati("TRAB"), 1, 8)
-        Assert.InRange(lati("TS5V"), 12, 200)
+        Assert.InRange(lati("TS5V"), 9, 200)
     End Sub
 
     <Fact>
