@@ -440,6 +440,51 @@ Public Class FrmTabellaPotenzeCinghie
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Mono's own new-row editing throws out of its DataGridView, so there a click on the new-row
+    ''' line adds the row to the grid's list with the chosen section, as DefaultValuesNeeded does,
+    ''' and a click on another row commits it, or cancels it while its key is incomplete. The
+    ''' new-row line comes back afterwards, with the list refreshed: at once, Mono throws again.
+    ''' The Up, Down and Enter keys, in the grid or in the cell being edited, act as the click.
+    ''' </summary>
+    Private Sub GrdPotenzaBase_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles GrdPotenzaBase.MouseDown
+        ScegliRiga(GrdPotenzaBase.HitTest(e.X, e.Y).RowIndex)
+    End Sub
+
+    Private Sub GrdPotenzaBase_PreviewKeyDown(ByVal sender As Object, ByVal e As PreviewKeyDownEventArgs) Handles GrdPotenzaBase.PreviewKeyDown
+        Select Case e.KeyCode
+            Case Keys.Down, Keys.Enter
+                ScegliRiga(GrdPotenzaBase.CurrentCellAddress.Y + 1)
+            Case Keys.Up
+                ScegliRiga(GrdPotenzaBase.CurrentCellAddress.Y - 1)
+        End Select
+    End Sub
+
+    Private Sub GrdPotenzaBase_EditingControlShowing(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs) Handles GrdPotenzaBase.EditingControlShowing
+        RemoveHandler e.Control.PreviewKeyDown, AddressOf GrdPotenzaBase_PreviewKeyDown
+        AddHandler e.Control.PreviewKeyDown, AddressOf GrdPotenzaBase_PreviewKeyDown
+    End Sub
+
+    Private Sub ScegliRiga(ByVal Riga As Integer)
+        If Type.GetType("Mono.Runtime") Is Nothing Or Riga < 0 Or Riga >= GrdPotenzaBase.RowCount Then Exit Sub
+        If GrdPotenzaBase.Rows(Riga).IsNewRow Then
+            GrdPotenzaBase.AllowUserToAddRows = False
+            DVPotenzaBase.AddNew()("CodiceTipoSezione") = CmbTipoSezione.SelectedValue
+        ElseIf Not GrdPotenzaBase.AllowUserToAddRows And Riga < GrdPotenzaBase.RowCount - 1 Then
+            GrdPotenzaBase.EndEdit()
+            Dim Nuova As DataRowView = DVPotenzaBase(DVPotenzaBase.Count - 1)
+            Try
+                Nuova.EndEdit()
+            Catch ex As Exception
+                Nuova.CancelEdit()
+            End Try
+            BeginInvoke(Sub()
+                            GrdPotenzaBase.AllowUserToAddRows = True
+                            CType(GrdPotenzaBase.BindingContext(DVPotenzaBase), CurrencyManager).Refresh()
+                        End Sub)
+        End If
+    End Sub
+
     Private Sub GrdPotenzaBase_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles GrdPotenzaBase.DataError
         Dim Result As DialogResult
 

@@ -10,6 +10,16 @@ Public Class ArchiviTest
         Attendi()
     End Sub
 
+    ''' <summary>Presses and releases the mouse on a row's Numero Giri cell, as a user's click does.</summary>
+    Private Shared Sub Clic(griglia As DataGridView, riga As Integer)
+        Dim cella = griglia.GetCellDisplayRectangle(2, riga, False)
+        Dim tasto As New MouseEventArgs(MouseButtons.Left, 1, cella.X + 5, cella.Y + 5, 0)
+        For Each evento In {"OnMouseDown", "OnMouseUp"}
+            griglia.GetType().GetMethod(evento, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(griglia, {tasto})
+        Next
+        Attendi()
+    End Sub
+
     ''' <summary>The table as the next start reads it, through the program's own adapter.</summary>
     Private Shared Function Riletta(adattatore As Object, tabella As String) As DataTable
         Dim letto As New DataSetCinghie()
@@ -158,24 +168,45 @@ Public Class ArchiviTest
                  Assert.NotEmpty(CType(Trova(Of DataGridView)(f, "GrdPotenzaControlla").DataSource, DataTable).Rows)
                  aggiunti = DSCinghie.CoefficientiCinghie.Count - aggiunti
 
-                 ' Three rows are too few; five ticked rows are too many.
+                 ' Three rows are too few.
                  Dim righe = DSCinghie.PotenzaBase.Select("CodiceTipoSezione = 'TRAB'")
                  righe(3).Delete()
                  calcola.PerformClick()
                  DSCinghie.PotenzaBase.RejectChanges()
-                 DSCinghie.PotenzaBase.Rows.Add(True, "TRAB", 700, 200, 3.0F)
-                 calcola.PerformClick()
-                 DSCinghie.PotenzaBase.RejectChanges()
 
-                 ' A base power typed in the grid goes to the archive.
+                 ' A fifth series typed into the new-row line takes the section once another row is
+                 ' clicked, and the new-row line comes back; one left without its speed is dropped.
                  Dim griglia = Trova(Of DataGridView)(f, "GrdPotenzaBase")
+                 For Each giri In {"700", Nothing}
+                     Dim nuova = griglia.NewRowIndex
+                     Clic(griglia, nuova)
+                     If giri IsNot Nothing Then Digita(griglia, "NumeroGiriDataGridViewTextBoxColumn", nuova, giri)
+                     Digita(griglia, "DiametroDataGridViewTextBoxColumn", nuova, "200")
+                     Digita(griglia, "PotenzaBaseDataGridViewTextBoxColumn", nuova, "3")
+                     Clic(griglia, 0)
+                     Assert.Equal(6, griglia.RowCount)
+                     Assert.True(griglia.Rows(5).IsNewRow)
+                 Next
+                 Dim quinta = Assert.Single(DSCinghie.PotenzaBase.Select("CodiceTipoSezione = 'TRAB' AND NumeroGiri = 700"))
+
+                 ' Five rows with four ticked are fitted from those four; five ticked are too many.
+                 Dim prima = DSCinghie.CoefficientiCinghie.Count
+                 calcola.PerformClick()
+                 Assert.Equal(prima + 1, DSCinghie.CoefficientiCinghie.Count)
+                 quinta("CK") = True
+                 calcola.PerformClick()
+                 Assert.Equal(prima + 1, DSCinghie.CoefficientiCinghie.Count)
+                 quinta("CK") = False
+
+                 ' A base power typed in the grid goes to the archive, and so does the fifth series.
                  Digita(griglia, "PotenzaBaseDataGridViewTextBoxColumn", 0, "2")
                  griglia.CurrentCell = griglia(0, 1)
                  Trova(Of Button)(f, "CmdSalva").PerformClick()
              End Sub)
         Assert.Equal(1, aggiunti)
         Assert.Equal({"Attenzione: Bisogna inserire almeno 4 serie di dati ", "Attenzione: Bisogna scegliere 4 serie di dati "}, messaggi)
-        Dim salvate = Riletta(DaPotenzaBase, "PotenzaBase").Select("CodiceTipoSezione = 'TRAB' AND PotenzaBase = 2")
-        Assert.Single(salvate)
+        Dim salvate = Riletta(DaPotenzaBase, "PotenzaBase")
+        Assert.Single(salvate.Select("CodiceTipoSezione = 'TRAB' AND PotenzaBase = 2"))
+        Assert.Single(salvate.Select("CodiceTipoSezione = 'TRAB' AND NumeroGiri = 700 AND Diametro = 200"))
     End Sub
 End Class
