@@ -101,9 +101,11 @@ Public Class FrmArchiviLunghezze
             GrdLunghezze.BeginEdit(True)
         Else
             ' No drops the row; the new-row placeholder cannot be removed.
+            ' The failed edit is ended, then the row is deleted from the data, which the grid follows.
             e.ThrowException = False
             e.Cancel = True
-            If Not GrdLunghezze.CurrentRow.IsNewRow Then GrdLunghezze.Rows.Remove(GrdLunghezze.CurrentRow)
+            GrdLunghezze.CancelEdit()
+            If Not GrdLunghezze.CurrentRow.IsNewRow Then GrdLunghezze.CurrentRow.DataBoundItem.Delete()
         End If
     End Sub
 

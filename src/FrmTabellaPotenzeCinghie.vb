@@ -501,9 +501,11 @@ Public Class FrmTabellaPotenzeCinghie
         Else
             e.ThrowException = False
             e.Cancel = True                ' don't switch back to default error handler
+            ' The failed edit is ended, then the row is deleted from the data, which the grid follows.
             ' The new-row placeholder cannot be removed, so only a committed row is deleted.
+            sender.CancelEdit()
             If Not sender.CurrentRow.IsNewRow Then
-                sender.Rows.Remove(sender.CurrentRow)
+                sender.CurrentRow.DataBoundItem.Delete()
             End If
 
         End If

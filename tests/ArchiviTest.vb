@@ -94,7 +94,7 @@ Public Class ArchiviTest
                  Digita(griglia, "LunghezzaPrim", 1, "abc")
                  Assert.True(griglia.IsCurrentCellInEditMode)
                  griglia.CancelEdit()
-             End Sub, "Yes")
+             End Sub, {"Yes"})
         Esegui(Sub() DSCinghie.LunghezzeCinghie.RejectChanges())
         Assert.Contains("Si è verificato un errore di compatibilità dei dati immessi", Assert.Single(domande))
         Dim salvate = Riletta(DaLunghezzeCinghie, "LunghezzeCinghie")
@@ -208,5 +208,50 @@ Public Class ArchiviTest
         Dim salvate = Riletta(DaPotenzaBase, "PotenzaBase")
         Assert.Single(salvate.Select("CodiceTipoSezione = 'TRAB' AND PotenzaBase = 2"))
         Assert.Single(salvate.Select("CodiceTipoSezione = 'TRAB' AND NumeroGiri = 700 AND Diametro = 200"))
+    End Sub
+
+    <Fact>
+    Public Sub IlNoAllaDomandaCancellaLaRiga()
+        ApreFinestre()
+        ' A key cell emptied and left asks what to do: No drops the row. A repeated question gets Yes.
+        Dim svuota = Sub(griglia As DataGridView, colonna As String, riga As Integer, altra As Integer)
+                         griglia.CurrentCell = griglia(colonna, riga)
+                         griglia.BeginEdit(True)
+                         griglia.EditingControl.Text = ""
+                         Clic(griglia, altra)
+                     End Sub
+        Dim domande = ApreDaCinghie("MnuLunghezze",
+             Sub(f)
+                 Dim griglia = Trova(Of DataGridView)(f, "GrdLunghezze")
+                 Trova(Of ComboBox)(f, "CmbTipoCinghia").SelectedValue = "TRAZ"
+                 Attendi()
+                 Dim righe = griglia.RowCount
+                 svuota(griglia, "LunghezzaPrim", 1, 3)
+                 Assert.Equal(righe - 1, griglia.RowCount)
+                 Assert.Equal({533, 584, 609}, Enumerable.Range(0, 3).Select(Function(i) CInt(griglia("LunghezzaPrim", i).Value)))
+                 Trova(Of Button)(f, "CmdSalva").PerformClick()
+             End Sub, {"No", "Yes"})
+        Assert.Empty(Riletta(DaLunghezzeCinghie, "LunghezzeCinghie").Select("CodiceTipoSezione = 'TRAZ' AND LunghezzaPrim = 558"))
+
+        ' A series typed into the new-row line of the power table, whose speed is then emptied.
+        domande.AddRange(ApreDaCinghie("MnuPotenze",
+             Sub(f)
+                 Trova(Of TabControl)(f, "TabControl1").SelectedIndex = 1
+                 Attendi()
+                 Trova(Of ComboBox)(f, "CmbTipoSezione").SelectedValue = "TRAZ"
+                 Dim griglia = Trova(Of DataGridView)(f, "GrdPotenzaBase")
+                 Dim righe = griglia.RowCount
+                 Dim nuova = griglia.NewRowIndex
+                 Clic(griglia, nuova)
+                 Digita(griglia, "NumeroGiriDataGridViewTextBoxColumn", nuova, "1450")
+                 Digita(griglia, "DiametroDataGridViewTextBoxColumn", nuova, "71")
+                 svuota(griglia, "NumeroGiriDataGridViewTextBoxColumn", nuova, 0)
+                 Assert.Equal(righe, griglia.RowCount)
+                 Assert.True(griglia.Rows(righe - 1).IsNewRow)
+                 Assert.Empty(DSCinghie.PotenzaBase.Select("CodiceTipoSezione = 'TRAZ' AND Diametro = 71"))
+                 Clic(griglia, 1)
+                 Assert.Equal(1, griglia.CurrentCell.RowIndex)
+             End Sub, {"No", "Yes"}))
+        Assert.Equal(2, domande.Count)
     End Sub
 End Class

@@ -41,9 +41,10 @@ Friend Module Interfaccia
 
     ''' <summary>
     ''' Runs the action while answering every modal window it opens: a message box is noted
-    ''' ("title: text") and answered with the button named, else its last, any other window is handed to risposta, or closed.
+    ''' ("title: text") and answered with the buttons named in turn, the last of them again once they
+    ''' run out, else with its last button; any other window is handed to risposta, or closed.
     ''' </summary>
-    Friend Function Dialoghi(azione As Action, Optional risposta As Action(Of Form) = Nothing, Optional pulsante As String = Nothing) As List(Of String)
+    Friend Function Dialoghi(azione As Action, Optional risposta As Action(Of Form) = Nothing, Optional nomiPulsanti As String() = Nothing) As List(Of String)
         Dim visti As New List(Of String)
         Dim inCorso As New HashSet(Of Form)
         Dim errore As Exception = Nothing
@@ -54,9 +55,9 @@ Friend Module Interfaccia
                                           Dim testo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                           If testo IsNot Nothing Then
                                               visti.Add(f.Text & ": " & CStr(testo.GetValue(f)))
-                                              ' The button named answers, else the last: OK, No or Cancel.
+                                              ' The buttons named answer in turn, else the last: OK, No or Cancel.
                                               Dim pulsanti = f.Controls.OfType(Of Button)()
-                                              If pulsante Is Nothing Then pulsanti.Last().PerformClick() Else pulsanti.First(Function(b) b.Text = pulsante).PerformClick()
+                                              If nomiPulsanti Is Nothing Then pulsanti.Last().PerformClick() Else pulsanti.First(Function(b) b.Text = nomiPulsanti(Math.Min(visti.Count, nomiPulsanti.Length) - 1)).PerformClick()
                                           ElseIf risposta IsNot Nothing Then
                                               inCorso.Add(f)
                                               ' Posted, so that the clock goes on answering what the answer opens.
@@ -87,7 +88,7 @@ Friend Module Interfaccia
     ''' Opens a window from the belt window's menu item or button of that name, as its click does,
     ''' works in it and closes it; returns the messages shown meanwhile.
     ''' </summary>
-    Friend Function ApreDaCinghie(voce As String, azioni As Action(Of Form), Optional pulsante As String = Nothing) As List(Of String)
+    Friend Function ApreDaCinghie(voce As String, azioni As Action(Of Form), Optional nomiPulsanti As String() = Nothing) As List(Of String)
         Dim messaggi As List(Of String) = Nothing
         Esegui(Sub() messaggi = Dialoghi(Sub() Gestore(Forms.FrmCalcolaCinghie, "ApreArchivi_Click", Membro(Forms.FrmCalcolaCinghie, voce)),
                                          Sub(f)
@@ -96,7 +97,7 @@ Friend Module Interfaccia
                                              Finally
                                                  f.Close()
                                              End Try
-                                         End Sub, pulsante))
+                                         End Sub, nomiPulsanti))
         Return messaggi
     End Function
 
