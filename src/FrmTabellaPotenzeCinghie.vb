@@ -502,10 +502,14 @@ Public Class FrmTabellaPotenzeCinghie
             e.ThrowException = False
             e.Cancel = True                ' don't switch back to default error handler
             ' The failed edit is ended, then the row is deleted from the data, which the grid follows.
-            ' The new-row placeholder cannot be removed, so only a committed row is deleted.
+            ' The new-row placeholder cannot be removed, so only a committed row is deleted. While it
+            ' goes, the new-row line is hidden, else Mono's grid starts there a row without its section.
             sender.CancelEdit()
             If Not sender.CurrentRow.IsNewRow Then
+                Dim NuovaRiga As Boolean = sender.AllowUserToAddRows
+                sender.AllowUserToAddRows = False
                 sender.CurrentRow.DataBoundItem.Delete()
+                sender.AllowUserToAddRows = NuovaRiga
             End If
 
         End If

@@ -233,7 +233,7 @@ Public Class ArchiviTest
              End Sub, {"No", "Yes"})
         Assert.Empty(Riletta(DaLunghezzeCinghie, "LunghezzeCinghie").Select("CodiceTipoSezione = 'TRAZ' AND LunghezzaPrim = 558"))
 
-        ' A series typed into the new-row line of the power table, whose speed is then emptied.
+        ' A series typed into the new-row line of the power table and committed, so the last row, whose speed is then emptied.
         domande.AddRange(ApreDaCinghie("MnuPotenze",
              Sub(f)
                  Trova(Of TabControl)(f, "TabControl1").SelectedIndex = 1
@@ -245,7 +245,8 @@ Public Class ArchiviTest
                  Clic(griglia, nuova)
                  Digita(griglia, "NumeroGiriDataGridViewTextBoxColumn", nuova, "1450")
                  Digita(griglia, "DiametroDataGridViewTextBoxColumn", nuova, "71")
-                 svuota(griglia, "NumeroGiriDataGridViewTextBoxColumn", nuova, 0)
+                 Clic(griglia, 1)
+                 svuota(griglia, "NumeroGiriDataGridViewTextBoxColumn", nuova, 1)
                  Assert.Equal(righe, griglia.RowCount)
                  Assert.True(griglia.Rows(righe - 1).IsNewRow)
                  Assert.Empty(DSCinghie.PotenzaBase.Select("CodiceTipoSezione = 'TRAZ' AND Diametro = 71"))
