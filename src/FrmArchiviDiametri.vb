@@ -21,6 +21,7 @@ Public Class FrmArchiviDiametri
             ' Selecting Z raises SelectedIndexChanged, which applies the first row filter.
             CmbTipoCinghia.Text = "Z"
         Catch ex As Exception
+            MostraErrore(ex, "")
         End Try
         CmbTipoCinghia.Focus()
     End Sub
@@ -107,12 +108,12 @@ Public Class FrmArchiviDiametri
             TipoCinghia = CmbTipoCinghia.Text
 
             With e.Row
-                ' New rows take the current section's code and name, so they match the active
-                ' filter and stay visible.
+                ' New rows take the current section's code and name, and level 1 while only that
+                ' level is shown, so they match the active filter and stay visible.
                 .Cells("CodiceTipoSezione").Value = CodiceTipoSezione
                 .Cells("TipoCinghia").Value = TipoCinghia
 
-                .Cells("Raccomandato").Value = 2
+                .Cells("Raccomandato").Value = If(OpzRaccomandati1.Checked, 1, 2)
             End With
         Catch ex As Exception
             MostraErrore(ex, "Aggiungenuovo Dato")

@@ -19,6 +19,7 @@ Public Class FrmArchiviLunghezze
             CmbTipoCinghia.SelectedIndex = 0
 
         Catch ex As Exception
+            MostraErrore(ex, "")
         End Try
         CmbTipoCinghia.Focus()
     End Sub

@@ -48,12 +48,11 @@ Public Class FrmArchiviSezioni
         EtiMassalineica.Text = CmbTipoCinghia.SelectedItem("Massalineica").ToString
 
         EtiArea.Text = VBCalcolaCinghie.AreaCinghia(CodiceTipoSezione).ToString("N2")
-        ' These columns may be empty for some sections. If one of them throws, the labels after it
-        ' keep the previous section's values.
+        ' These columns may be empty for some sections, which then show blank labels.
         Try
-            EtiDiffLe.Text = CmbTipoCinghia.SelectedItem("DiffLe")
+            EtiDiffLe.Text = CmbTipoCinghia.SelectedItem("DiffLe").ToString
             EtiDMassimo.Text = CmbTipoCinghia.SelectedItem("DMassimo").ToString
-            EtiBasePrimitiva.Text = CmbTipoCinghia.SelectedItem("BasePrimitiva")
+            EtiBasePrimitiva.Text = CmbTipoCinghia.SelectedItem("BasePrimitiva").ToString
         Catch ex As Exception
 
         End Try
@@ -172,9 +171,13 @@ Public Class FrmArchiviSezioni
         g.DrawLines(MypenMeccanico, PuntiSezione)
 
         'assegna l'immagine e pulisce l'oggetto graphic
+        If EtiGraficoSezione.Image IsNot Nothing Then EtiGraficoSezione.Image.Dispose()
         EtiGraficoSezione.Image = BITM
-        ' The bitmap stays with the label; only the Graphics is released.
+        ' The new bitmap stays with the label; the previous one, the Graphics, the pen and the
+        ' font are released.
         g.Dispose()
+        MypenMeccanico.Dispose()
+        FontM.Dispose()
     End Sub
 
     Private Sub DisegnaSezioneV(ByVal CodiceTipoSezione As String)
@@ -283,8 +286,11 @@ Public Class FrmArchiviSezioni
         g.DrawLines(MypenMeccanico, PuntiSezione)
 
         'assegna l'immagine e svuota l'oggetto graphic
+        If EtiGraficoSezione.Image IsNot Nothing Then EtiGraficoSezione.Image.Dispose()
         EtiGraficoSezione.Image = BITM
         g.Dispose()
+        MypenMeccanico.Dispose()
+        FontM.Dispose()
 
 
     End Sub

@@ -112,7 +112,7 @@ Partial Public Class FrmCalcolaCinghie
                 If TxtPotenza.Text = "" Then
                     PotenzaMotrice = 0.0
                 Else
-                    PotenzaMotrice = Convert.ToSingle(TxtPotenza.Text)
+                    Single.TryParse(TxtPotenza.Text, PotenzaMotrice)
                 End If
 
             Case "TxtFattoreServizio"
@@ -120,13 +120,13 @@ Partial Public Class FrmCalcolaCinghie
                     ' An empty service factor counts as 1, so corrected power equals motor power.
                     FattorediServizio = 1
                 Else
-                    FattorediServizio = Convert.ToSingle(TxtFattoreServizio.Text)
+                    Single.TryParse(TxtFattoreServizio.Text, FattorediServizio)
                 End If
             Case "TxtInterasse"
                 If TxtInterasse.Text = "" Then
                     Interasse = 0.0
                 Else
-                    Interasse = Convert.ToSingle(StrValore)
+                    Single.TryParse(StrValore, Interasse)
                 End If
 
                 ' A new centre distance keeps the percentage and rescales the delta: 5% of 1000
@@ -139,7 +139,7 @@ Partial Public Class FrmCalcolaCinghie
                 If TxtPercInterasse.Text = "" Then
                     PercInterasse = 0.0
                 Else
-                    PercInterasse = Convert.ToSingle(TxtPercInterasse.Text)
+                    Single.TryParse(TxtPercInterasse.Text, PercInterasse)
                 End If
                 ' Only a user edit of the percentage rewrites the delta. The delta box then raises
                 ' this handler without focus, so it does not write the percentage back.
@@ -154,7 +154,7 @@ Partial Public Class FrmCalcolaCinghie
                 If TxtDeltaInterasse.Text = "" Then
                     DeltaInterasse = 0.0
                 Else
-                    DeltaInterasse = Convert.ToSingle(TxtDeltaInterasse.Text)
+                    Single.TryParse(TxtDeltaInterasse.Text, DeltaInterasse)
                 End If
 
                 If TxtDeltaInterasse.Focused Then

@@ -1218,7 +1218,7 @@ Partial Class FrmCalcolaCinghie
         '
         Me.LunghezzaPrimitivaDataGridViewTextBoxColumn.DataPropertyName = "LunghezzaPrimitiva"
         DataGridViewCellStyle9.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
-        DataGridViewCellStyle9.NullValue = "N0"
+        DataGridViewCellStyle9.Format = "N0"
         DataGridViewCellStyle9.Padding = New System.Windows.Forms.Padding(0, 0, 5, 0)
         Me.LunghezzaPrimitivaDataGridViewTextBoxColumn.DefaultCellStyle = DataGridViewCellStyle9
         Me.LunghezzaPrimitivaDataGridViewTextBoxColumn.HeaderText = "Lunghezza Primitiva"

@@ -349,6 +349,7 @@ Public Class FrmSceltaTipoCinghia
             MostraErrore(ex, "")
         End Try
 
+        Penna.Dispose()
     End Sub
     ''' <summary>
     ''' SP narrow sections on a 2–400 kW by 200–5000 rpm chart. Only RegZ–RegC are built here.
@@ -571,6 +572,7 @@ Public Class FrmSceltaTipoCinghia
             MostraErrore(ex, "")
         End Try
 
+        Penna.Dispose()
     End Sub
     ''' <summary>
     ''' V narrow sections on a 1–1000 kW by 100–10000 rpm chart. The 28-entry power array is what
@@ -756,6 +758,7 @@ Public Class FrmSceltaTipoCinghia
         End Try
 
 
+        Penna.Dispose()
     End Sub
 #End Region
 
@@ -837,8 +840,9 @@ Public Class FrmSceltaTipoCinghia
         If Potenza > 0 And GiriMinuto > 100 Then
             ' Regions are tested in order and the first hit wins. The index into NomiCinghie
             ' follows that order (RegZ → 0, RegA → 1, …), so the names array and the region set
-            ' must stay aligned. PuntoP is in the same flipped plot pixels the regions were built
-            ' in, not in device pixels.
+            ' must stay aligned; a region past the loader's names is left from another chart or
+            ' never built, and is skipped. PuntoP is in the same flipped plot pixels the regions
+            ' were built in, not in device pixels.
             Dim PuntoP As New Point(Xcor(Potenza), Ycor(GiriMinuto))
             Dim Penna As New Pen(Color.Blue, 2)
 
@@ -855,10 +859,10 @@ Public Class FrmSceltaTipoCinghia
             ElseIf RegC.IsVisible(PuntoP) Then
                 G1.FillRegion(Brushes.Bisque, RegC)
                 TipoCinghia = NomiCinghie(3).ToString
-            ElseIf RegD.IsVisible(PuntoP) Then
+            ElseIf NomiCinghie.Length > 4 AndAlso RegD.IsVisible(PuntoP) Then
                 G1.FillRegion(Brushes.Bisque, RegD)
                 TipoCinghia = NomiCinghie(4).ToString
-            ElseIf RegE.IsVisible(PuntoP) Then
+            ElseIf NomiCinghie.Length > 5 AndAlso RegE.IsVisible(PuntoP) Then
                 G1.FillRegion(Brushes.Bisque, RegE)
                 TipoCinghia = NomiCinghie(5).ToString
             Else
@@ -999,6 +1003,10 @@ Public Class FrmSceltaTipoCinghia
         G1.DrawString("rpm", FontT, Brushes.Black, -DeltaXI, -Ycor(1500))
         PenW.Dispose()
         PenH.Dispose()
+        PenP.Dispose()
+        FontN.Dispose()
+        FontT.Dispose()
+        TextR.Dispose()
         ' The result label is refreshed on every paint, including print preview, and is cleared
         ' when no region contains the point.
         TxtTipoCinghia.Text = TipoCinghia
@@ -1086,13 +1094,13 @@ Public Class FrmSceltaTipoCinghia
                 ElseIf RegB.IsVisible(PuntoP) Then
                     G1.FillRegion(Brushes.Bisque, RegB)
                     TipoCinghia = NomiCinghie(2).ToString
-                ElseIf RegC.IsVisible(PuntoP) Then
+                ElseIf NomiCinghie.Length > 3 AndAlso RegC.IsVisible(PuntoP) Then
                     G1.FillRegion(Brushes.Bisque, RegC)
                     TipoCinghia = NomiCinghie(3).ToString
-                ElseIf RegD.IsVisible(PuntoP) Then
+                ElseIf NomiCinghie.Length > 4 AndAlso RegD.IsVisible(PuntoP) Then
                     G1.FillRegion(Brushes.Bisque, RegD)
                     TipoCinghia = NomiCinghie(4).ToString
-                ElseIf RegE.IsVisible(PuntoP) Then
+                ElseIf NomiCinghie.Length > 5 AndAlso RegE.IsVisible(PuntoP) Then
                     G1.FillRegion(Brushes.Bisque, RegE)
                     TipoCinghia = NomiCinghie(5).ToString
                 Else
@@ -1236,6 +1244,10 @@ Public Class FrmSceltaTipoCinghia
         G1.DrawString("rpm", FontT, Brushes.Black, -DX, -Ycor(1500))
         PenW.Dispose()
         PenH.Dispose()
+        PenP.Dispose()
+        FontN.Dispose()
+        FontT.Dispose()
+        TextR.Dispose()
         TxtTipoCinghia.Text = TipoCinghia
         EtiTipoCinghia.Text = TipoCinghia
         EtiAltezza.Text = AltezzaD.ToString
@@ -1401,6 +1413,8 @@ Public Class FrmSceltaTipoCinghia
         Catch ex As Exception
             VBInizio.MostraErrore(ex, "Stampa")
         End Try
+        anteprimastampa.Dispose()
+        fontpag.Dispose()
     End Sub
 
 #Region "---->Stampa"

@@ -75,12 +75,12 @@ Public Class FrmTabellaPotenzeCinghie
         DVDiametriPulegge.RowFilter = Nothing
         DVDiametriPulegge.RowFilter = "TipoCinghia like '" & StringaTipoCinghia & "'"
 
-        ' Diameter columns are filtered by the shown type name, power data by the section code.
+        ' Diameter columns and power data are both filtered by the section code.
         StringaCodiceSezione = CmbTipoCinghia.SelectedValue
 
         ' The tables must be rebuilt before loading, since the loaders fill the new tables'
         ' columns by position.
-        CreaTabellePotenza(StringaTipoCinghia)
+        CreaTabellePotenza(StringaCodiceSezione)
         CaricaDatiPotenzaBase(StringaCodiceSezione)
         CaricaDatiPotenzaAddizionale(StringaCodiceSezione)
 
@@ -97,7 +97,7 @@ Public Class FrmTabellaPotenzeCinghie
     ''' Column 0 of the base table holds the speed in rpm despite its name, and Int16 caps it at
     ''' 32767. Each further column is one pulley diameter of the type, named by its value.
     ''' </summary>
-    Private Sub CreaTabellePotenza(ByRef TipoCinghia As String)
+    Private Sub CreaTabellePotenza(ByRef CodiceTipoSezione As String)
         Dim Stringa_Filtro As String
 
         ' On the first call both tables are Nothing, and the Try swallows the resulting error so
@@ -116,7 +116,7 @@ Public Class FrmTabellaPotenzeCinghie
 
         End Try
         
-        Stringa_Filtro = "TipoCinghia like '" & TipoCinghia & "'"
+        Stringa_Filtro = "CodiceTipoSezione like '" & CodiceTipoSezione & "'"
 
         '--------------------------Crea Tabella Base
         TabellaPotenzaBase = New DataTable("PotenzaBaseCinghia")
@@ -203,9 +203,8 @@ Public Class FrmTabellaPotenzeCinghie
             Riga(0) = J
 
 
-            ' Values are placed by position. Cell Riga_Diametro + 1 must be the column made for
-            ' the same diameter, which holds only if this Select returns the same rows in the same
-            ' order as the one in CreaTabellePotenza.
+            ' Values are placed by position. Cell Riga_Diametro + 1 is the column made for the same
+            ' diameter, since this Select has the same filter as the one in CreaTabellePotenza.
             RigaDiam = DSCinghie.Tables("DiametriPulegge").Select(FiltroRiga)
 
             For Riga_Diametro = 0 To RigaDiam.Length - 1
@@ -368,12 +367,12 @@ Public Class FrmTabellaPotenzeCinghie
         Dim FiltroRiga As String
 
         ' Requires TabellaPotenzaBase to exist already. Its diameter columns are the ones built
-        ' for the section chosen on the first tab, not for CmbTipoSezione.
-        TabellaPotenzaBase.Clear()
+        ' for the section chosen on the first tab, so they are built again for another section.
+        If StringaCodiceSezione <> CmbTipoCinghia.SelectedValue Then CreaTabellePotenza(StringaCodiceSezione) Else TabellaPotenzaBase.Clear()
         GrdPotenzaControlla.DataSource = TabellaPotenzaBase
 
         StringaTipoCinghia = CmbTipoSezione.Text
-        FiltroRiga = "TipoCinghia like '" & StringaTipoCinghia & "'"
+        FiltroRiga = "CodiceTipoSezione like '" & StringaCodiceSezione & "'"
         StringaCodiceSezione = CmbTipoSezione.SelectedValue
 
         ' The second parameter of TrovaDMassimoMinimo is Dmax, so DMin here receives the largest

@@ -162,10 +162,10 @@ Module VBCalcolaCinghie
         Dim Interasse As Single
         Dim TempRap As Single
         If RapTrasm > 1 Then TempRap = RapTrasm
-        If RapTrasm < 1 Then TempRap = RapTrasm
+        If RapTrasm < 1 Then TempRap = 1 / RapTrasm : RapTrasm = TempRap
         Select Case RapTrasm
             ' Ratios from 1 to 3 give (i + 1)·d/2 + d, so i 2 and d 100 give 250. Above 3 the
-            ' result is i·d. A ratio below 1 matches no case and returns 0.
+            ' result is i·d. A ratio below 1 is inverted first, so 0.5 gives the same as 2.
             Case 1 To 3
                 Interasse = (RapTrasm + 1) * Dmin / 2 + Dmin
             Case Is > 3
@@ -241,7 +241,7 @@ Module VBCalcolaCinghie
         CL = Math.Log10(LungPrimitiva / LungRiferimento)
 
         Dim Termine As Single = d * WSp
-        Return Termine * CL
+        Return C4 * Termine * CL
 
 
     End Function
@@ -273,11 +273,10 @@ Module VBCalcolaCinghie
         Return Alfa
     End Function
     Private Function NumeroCinghie(ByVal PotCorretta As Single, ByVal PotCinghia As Single, ByRef NC As Single) As Integer
-        ' NC keeps the unrounded quotient. CInt rounds to the nearest integer with ties to even,
-        ' so 2.5 gives 2 and 3.5 gives 4. A zero PotCinghia makes the quotient infinite, and CInt
-        ' then throws OverflowException.
+        ' NC keeps the unrounded quotient. Any fraction needs one more belt, so 2.3 gives 3. A
+        ' zero PotCinghia makes the quotient infinite, and CInt then throws OverflowException.
         NC = PotCorretta / PotCinghia
-        Dim NumCinghie As Integer = CInt(NC)
+        Dim NumCinghie As Integer = CInt(Math.Ceiling(NC))
         Return NumCinghie
     End Function
 
@@ -291,8 +290,8 @@ Module VBCalcolaCinghie
         If TipoCinghia = "" Then Return 0
 
         Dim Diam As Single = Dmot * RapportoTrasmissione
-        Dim StrRicerca1 As String = "TipoCinghia like '" & TipoCinghia & "' and Diametri <= " & Diam
-        Dim StrRicerca2 As String = "TipoCinghia like '" & TipoCinghia & "' and Diametri >= " & Diam
+        Dim StrRicerca1 As String = "TipoCinghia like '" & TipoCinghia & "' and Diametri <= " & Diam.ToString(Globalization.CultureInfo.InvariantCulture)
+        Dim StrRicerca2 As String = "TipoCinghia like '" & TipoCinghia & "' and Diametri >= " & Diam.ToString(Globalization.CultureInfo.InvariantCulture)
         Dim Riga1() As DataRow = DSCinghie.Tables("DiametriPulegge").Select(StrRicerca1)
         Dim Riga2() As DataRow = DSCinghie.Tables("DiametriPulegge").Select(StrRicerca2)
 
@@ -401,36 +400,38 @@ Module VBCalcolaCinghie
         ' A ratio below 1 is inverted, so 0.5 and 2 both give 1.13.
         If Rk < 1 Then Rk = 1 / Rk
         FB = 0
+        ' Each range starts where the one before ends and the first match wins, so a ratio such
+        ' as 1.5625 falls in no gap.
         Select Case Rk
             Case 1 To 1.019
                 FB = 1
-            Case 1.02 To 1.032
+            Case 1.019 To 1.032
                 FB = 1.01
-            Case 1.033 To 1.055
+            Case 1.032 To 1.055
                 FB = 1.02
-            Case 1.056 To 1.081
+            Case 1.055 To 1.081
                 FB = 1.03
-            Case 1.082 To 1.109
+            Case 1.081 To 1.109
                 FB = 1.04
-            Case 1.11 To 1.142
+            Case 1.109 To 1.142
                 FB = 1.05
-            Case 1.143 To 1.178
+            Case 1.142 To 1.178
                 FB = 1.06
-            Case 1.179 To 1.222
+            Case 1.178 To 1.222
                 FB = 1.07
-            Case 1.223 To 1.274
+            Case 1.222 To 1.274
                 FB = 1.08
-            Case 1.275 To 1.34
+            Case 1.274 To 1.34
                 FB = 1.09
-            Case 1.341 To 1.429
+            Case 1.34 To 1.429
                 FB = 1.1
-            Case 1.43 To 1.562
+            Case 1.429 To 1.562
                 FB = 1.11
-            Case 1.563 To 1.814
+            Case 1.562 To 1.814
                 FB = 1.12
-            Case 1.815 To 2.948
+            Case 1.814 To 2.948
                 FB = 1.13
-            Case Is > 2.949
+            Case Is > 2.948
                 FB = 1.14
         End Select
 
@@ -556,6 +557,10 @@ Module VBCalcolaCinghie
         Dim V2 As Single = V1 ^ 2
         Dim V4 As Single = CSng(Math.Log10(V1))
         CoefficientiUNI8990(TipoCinghia, Coeffc)
+        C1 = Coeffc(1)
+        C2 = Coeffc(2)
+        C3 = Coeffc(3)
+        C4 = Coeffc(4)
         Dim V5 As Single = Ws * Db / 2000
         If V5 > 34 Then Return 0
         Return Db * Ws * ((C1 - C2 / Db - C3 * (Ws * Db) ^ 2 - C4 * Math.Log10(Ws * Db)))
@@ -683,8 +688,7 @@ Module VBCalcolaCinghie
         Dim dmin, dmax As Integer
         dmin = 0
         dmax = 0
-        ' An unknown type leaves all sizes at 0. Dminimo is never written, so the caller's value
-        ' is kept.
+        ' An unknown type leaves all sizes at 0, Dminimo included.
         Select Case TipoCinghia
             Case "Z"
                 Bmin = 10
@@ -735,6 +739,7 @@ Module VBCalcolaCinghie
         Altezza = CType((BMax - (Bmin - Amax) / (2 * Math.Tan(Math.PI * Beta / 180))), Single)
         Area = CType(((Amin + Bmin) * BMax / 2), Single)
         MassaLineica = massa
+        Dminimo = dmin
     End Sub
 
     Private Function AbakRapportoTrasmissione() As Single

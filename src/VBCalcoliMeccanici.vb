@@ -22,9 +22,9 @@ Module VBCalcoliMeccanici
         tmp1 = Math.Round(tmp - tmpFloor, 4)
         MMResidui = Math.Round(tmp1 * 25.4, 4)
         PolliciInteri = tmpFloor.ToString.Trim
-        ' Only an exact match of the rounded fraction sets PolliciFrazione; any other value leaves
-        ' it unchanged.
-        Select Case tmp1
+        ' Only an exact match of the rounded remainder in millimetres (1/64" is 0.3968 mm) sets
+        ' PolliciFrazione; any other value leaves it unchanged.
+        Select Case MMResidui
             Case 0.3968F
                 PolliciFrazione = "1/64"
             Case 0.7937F

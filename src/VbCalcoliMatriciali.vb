@@ -9,7 +9,7 @@ Module VbCalcoliMatriciali
     Private YM(2) As Double
     Private X(2) As Double
 
-    Sub CalcolaSistema(ByVal P As Double, ByVal CF(,) As Decimal, ByVal TN() As Decimal, ByVal XM() As Decimal, Optional ByVal Stato As Integer = 0)
+    Sub CalcolaSistema(ByVal P As Double, ByVal CF(,) As Decimal, ByVal TN() As Decimal, ByVal XM() As Decimal, Optional ByRef Stato As Integer = 0)
         On Error GoTo L0
         CalcolaSistemaGauss(P, CF, TN, XM, Stato)
         Exit Sub
@@ -17,7 +17,7 @@ L0: Stato = -1
     End Sub
 
 
-    Sub CalcolaSistemaGauss(ByVal P As Double, ByVal CF(,) As Decimal, ByVal TN() As Decimal, ByVal XM() As Decimal, Optional ByVal Stato As Integer = 0)
+    Sub CalcolaSistemaGauss(ByVal P As Double, ByVal CF(,) As Decimal, ByVal TN() As Decimal, ByVal XM() As Decimal, Optional ByRef Stato As Integer = 0)
         Dim StatoPivot As Integer
         On Error GoTo L0
         Dim I As Integer, K As Integer, J As Integer, N6 As Integer
@@ -93,7 +93,7 @@ L0:
 
 
 
-    Sub CalcolaSistemaCholesky(ByVal P As Double, ByVal CF(,) As Double, ByVal TN() As Double, ByVal XM() As Double, ByVal Stato As Integer)
+    Sub CalcolaSistemaCholesky(ByVal P As Double, ByVal CF(,) As Double, ByVal TN() As Double, ByVal XM() As Double, ByRef Stato As Integer)
         On Error GoTo L2
         Dim I As Integer, Imax As Integer, J As Integer, N6 As Integer, Somma As Double
         Dim MCOEF(,) As Object, MK(,) As Object, MY(,) As Object, ML(,) As Object, MV() As Object
@@ -215,7 +215,7 @@ L0:
         Stato = 1
         Exit Sub
 L2: Stato = -1
-        Resume
+        Exit Sub
     End Sub
 
 
@@ -223,7 +223,7 @@ L2: Stato = -1
     ''' Swaps row RigaIN with the row from RigaIN to R that has the largest absolute value in
     ''' ColonnaIN, across all columns. On ties the upper row is kept and no swap is made.
     ''' </summary>
-    Sub Pivotizza(ByVal RigaIN As Double, ByVal ColonnaIN As Double, ByVal AM(,) As Decimal, Optional ByVal Stato As Integer = 0)
+    Sub Pivotizza(ByVal RigaIN As Double, ByVal ColonnaIN As Double, ByVal AM(,) As Decimal, Optional ByRef Stato As Integer = 0)
         Dim R As Integer, C As Integer
         Dim AP As Integer, IND As Integer
         Dim RG As Double

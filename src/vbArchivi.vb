@@ -26,7 +26,8 @@ Module VbArchivi
                 .Multiselect = False
                 .ShowReadOnly = True
                 .DefaultExt = TipoArchivio
-                .ShowDialog()
+                ' A cancelled dialog keeps the preset name, so it is refused here.
+                If .ShowDialog() <> DialogResult.OK Then Stato = -1 : Exit Sub
                 If .FileName = "" Then
                     Stato = -1
                 End If

@@ -77,16 +77,16 @@ Public Class ArchiviTest
                  ' Edit the first pitch length: the inner length follows, A's offset being -33.
                  Digita(griglia, "LunghezzaPrim", 0, "545")
                  Assert.Equal(512, CInt(griglia("LunghezzaIntEst", 0).Value))
-                 ' A new row from the navigator takes the section.
+                 ' The last length of A goes.
+                 griglia.CurrentCell = griglia(0, griglia.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(If(r.Cells("LunghezzaPrim").Value, 0)) = 3081).Index)
+                 Trova(Of BindingNavigator)(f, "BdnLunghezzeCinghie").DeleteItem.PerformClick()
+                 ' A new row from the navigator takes the section, and is saved while still on its row.
                  Trova(Of BindingNavigator)(f, "BdnLunghezzeCinghie").AddNewItem.PerformClick()
                  Attendi()
                  Dim nuova = griglia.Rows.Cast(Of DataGridViewRow).Last(Function(r) r.DataBoundItem IsNot Nothing).Index
                  Assert.Equal("A", griglia("NomeTipoSezione", nuova).Value)
                  Digita(griglia, "LunghezzaPrim", nuova, "3001")
                  Assert.Equal(2968, CInt(griglia("LunghezzaIntEst", nuova).Value))
-                 ' The last length of A goes.
-                 griglia.CurrentCell = griglia(0, griglia.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(If(r.Cells("LunghezzaPrim").Value, 0)) = 3081).Index)
-                 Trova(Of BindingNavigator)(f, "BdnLunghezzeCinghie").DeleteItem.PerformClick()
                  Trova(Of Button)(f, "CmdSalva").PerformClick()
                  Attendi()
 
@@ -167,6 +167,11 @@ Public Class ArchiviTest
                  Assert.InRange(CDbl(nuovi("C4")) / CDbl(coefficienti("C4")), 0.999, 1.001)
                  Assert.NotEmpty(CType(Trova(Of DataGridView)(f, "GrdPotenzaControlla").DataSource, DataTable).Rows)
                  aggiunti = DSCinghie.CoefficientiCinghie.Count - aggiunti
+                 ' Another section than the first tab's gets its own diameters in the check table.
+                 Trova(Of ComboBox)(f, "CmbTipoSezione").SelectedValue = "TRAE"
+                 calcola.PerformClick()
+                 Assert.Equal("450", CType(Trova(Of DataGridView)(f, "GrdPotenzaControlla").DataSource, DataTable).Columns(1).ColumnName)
+                 Trova(Of ComboBox)(f, "CmbTipoSezione").SelectedValue = "TRAB"
 
                  ' Three rows are too few.
                  Dim righe = DSCinghie.PotenzaBase.Select("CodiceTipoSezione = 'TRAB'")

@@ -65,6 +65,10 @@ Public Class CinghieTest
                    Assert.InRange(riga.NumeroCinghie, 1, 10)
                    Assert.True(CSng(riga("TMagMax")) > CSng(riga("TMinMax")))
                    Assert.InRange(CSng(riga("Vper")), riga.Diametro1 * 1200 / 19108 - 0.01, riga.Diametro1 * 1200 / 19108 + 0.01)
+                   ' The length correction is C4·d·ω·log(Lc/L), Lc being the length at the given centre distance.
+                   Dim c4 = CSng(DSCinghie.CoefficientiCUNI8980.Select("CodiceSezione = '" & riga.CodiceTipoSezione & "'")(0)("C4"))
+                   Dim lc = CInt(CLunghezzaPrimitiva(riga.Diametro2, riga.Diametro1, 900))
+                   Assert.Equal(c4 * riga.Diametro1 * VelocitaAngolare(1200) * Math.Log10(lc / riga.LunghezzaPrimitiva), riga.CoeffCLUNI8980, 4)
 
                    ' The ratio tolerance is in %: at 1 % every D2/D1 lies within 1 % of 2, at 5 % more drives fit.
                    Assert.All(DSCinghie.RisultatiCinghia, Sub(r) Assert.InRange(r.RapportoTrasmCalcolato, 1.98, 2.02))
@@ -136,6 +140,12 @@ Public Class CinghieTest
                    Scrive(cinghie.TxtRapportoTrasm, "0")
                    Assert.Empty(DSCinghie.RisultatiCinghia)
                    Assert.Equal("Calcoli non effettuati", Forms.FRmInizio.BarraStato.Panels(0).Text)
+
+                   ' A lone sign or a letter reads as 0.
+                   Scrive(cinghie.TxtPotenza, "-")
+                   Assert.Equal("0", cinghie.EtiPotenzaCorretta.Text)
+                   Scrive(cinghie.TxtInterasse, "x")
+                   Assert.Equal("0", cinghie.EtiInterasseMassimo.Text)
 
                    cinghie.Ck_n1_i.Checked = True
                    cinghie.CmdProva.PerformClick()

@@ -6,7 +6,7 @@ Public Class GraficoServizioTest
         ApreFinestre()
         Dim zone As New List(Of String)
         Dim anteprima As Boolean
-        For Each famiglia In {"OpzClassiche", "OpzTipoStretteSP", "OpzTipoStretteV"}
+        For Each famiglia In {"OpzTipoStretteSP", "OpzTipoStretteV", "OpzClassiche"}
             Esegui(Sub()
                        Dim inizio = Forms.FRmInizio
                        If famiglia = "OpzClassiche" Then inizio.OpzClassiche.Checked = True Else inizio.OpzStrette.Checked = True
@@ -32,13 +32,17 @@ Public Class GraficoServizioTest
                      potenza.Text = "1"
                      Trova(Of Button)(f, "CdmCalcola").PerformClick()
                      zone.Add(nome.Text)
+                     ' Off the chart, the point lies on its right edge, in no zone.
+                     potenza.Text = "5000"
+                     Trova(Of Button)(f, "CdmCalcola").PerformClick()
+                     zone.Add(nome.Text)
                      If famiglia = "OpzClassiche" Then Trova(Of Button)(f, "Button1").PerformClick()
                  End Sub)
             ' The print preview needs a printer: CUPS with a queue, as .ci/run sets up.
             Assert.Empty(messaggi)
         Next
         Esegui(Sub() Forms.FRmInizio.OpzClassiche.Checked = True)
-        Assert.Equal({"C", "A", "SPA", "SPZ", "5V", "3V"}, zone)
+        Assert.Equal({"SPA", "SPZ", "", "5V", "3V", "", "C", "A", ""}, zone)
         Assert.True(anteprima)
     End Sub
 
