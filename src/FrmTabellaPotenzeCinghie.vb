@@ -354,7 +354,6 @@ Public Class FrmTabellaPotenzeCinghie
         DSCinghie.Tables("CoefficientiCinghie").Rows.Add(NewRiga)
 
         '--------------------------Crea la tabella potenze per controllo
-        Dim StringaTipoCinghia As String
         Dim DMin, Npulegge, DMax As Integer
         Dim nGiriMIni, nGiriMax As Integer
         Dim J As Integer
@@ -371,7 +370,6 @@ Public Class FrmTabellaPotenzeCinghie
         If StringaCodiceSezione <> CmbTipoCinghia.SelectedValue Then CreaTabellePotenza(StringaCodiceSezione) Else TabellaPotenzaBase.Clear()
         GrdPotenzaControlla.DataSource = TabellaPotenzaBase
 
-        StringaTipoCinghia = CmbTipoSezione.Text
         FiltroRiga = "CodiceTipoSezione like '" & StringaCodiceSezione & "'"
         StringaCodiceSezione = CmbTipoSezione.SelectedValue
 
