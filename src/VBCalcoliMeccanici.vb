@@ -22,14 +22,14 @@ Module VBCalcoliMeccanici
         tmp1 = Math.Round(tmp - tmpFloor, 4)
         MMResidui = Math.Round(tmp1 * 25.4, 4)
         PolliciInteri = tmpFloor.ToString.Trim
-        ' Only an exact match of the rounded remainder in millimetres (1/64" is 0.3968 mm) sets
-        ' PolliciFrazione; any other value leaves it unchanged.
-        Select Case MMResidui
-            Case 0.3968F
+        ' The fraction is rounded to the nearest sixty-fourth (1/64" is 0.3968 mm); only 1/64, 1/32
+        ' and 3/64 set PolliciFrazione, any other value leaves it unchanged.
+        Select Case Math.Round(tmp1 * 64)
+            Case 1
                 PolliciFrazione = "1/64"
-            Case 0.7937F
+            Case 2
                 PolliciFrazione = "1/32"
-            Case 1.1906F
+            Case 3
                 PolliciFrazione = "3/64"
 
         End Select
