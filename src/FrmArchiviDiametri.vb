@@ -15,7 +15,7 @@ Public Class FrmArchiviDiametri
         Me.Close()
     End Sub
 
-    Private Sub FrmDiametri_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmArchiviDiametri_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             InizializzaBinding()
             ' Selecting Z raises SelectedIndexChanged, which applies the first row filter.

@@ -10,7 +10,7 @@ Public Class FrmArchiviLunghezze
         Close()
     End Sub
 
-    Private Sub FrmDiametri_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmArchiviLunghezze_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             InizializzaBinding()

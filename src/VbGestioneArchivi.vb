@@ -323,7 +323,7 @@ Module VbGestioneArchivi
     ''' These adapters are built without AddWithKey. Calling this replaces DaPotenzaBase, which
     ''' CaricaDatiCinghie set up with key information.
     ''' </summary>
-    Private Sub AbaKCreaDataAdapter()
+    Private Sub AbakCreaDataAdapter()
         'Dichiarazioni del Data Adapter per file tabella cinghie
         Dim SQLTxt As String = ""    'Stringa SQL di select
 
@@ -348,7 +348,7 @@ Module VbGestioneArchivi
     End Sub
 
     ''' <summary>
-    ''' Needs the adapters from AbaKCreaDataAdapter. Without them they have no select command, and
+    ''' Needs the adapters from AbakCreaDataAdapter. Without them they have no select command, and
     ''' the failure is only shown in a message. Filling TipoSezione adds to the rows built in code,
     ''' and if the schema has no primary key the same section appears twice.
     ''' </summary>

@@ -6,7 +6,7 @@ Module VbArchivi
             ByRef Database As String, _
             Optional ByRef Stato As Integer = 0)
         Dim ArchivioRichiesto As String
-        Dim PosizioneDelPunto As Int16
+        Dim PosizioneUltimaBarra As Int16
 
         ArchivioRichiesto = Archivio
         ' 10 means found. AggiornaSettaggio saves the path only when Stato > 0; -1 means cancelled
@@ -37,10 +37,10 @@ Module VbArchivi
                     Database = .FileName
                     ' Index of the last backslash. The folder below keeps the trailing "\", e.g.
                     ' "C:\dati\".
-                    PosizioneDelPunto = CShort(Database.LastIndexOf("\"))
-                    CartellaDatabase = Database.Substring(0, PosizioneDelPunto + 1)
+                    PosizioneUltimaBarra = CShort(Database.LastIndexOf("\"))
+                    CartellaDatabase = Database.Substring(0, PosizioneUltimaBarra + 1)
                     ' Remove keeps the separator, so "C:\dati\a.mdb" gives "\a.mdb", not "a.mdb".
-                    If Archivio = "" Then Archivio = Database.Remove(0, PosizioneDelPunto)
+                    If Archivio = "" Then Archivio = Database.Remove(0, PosizioneUltimaBarra)
                 Else
                     Stato = -1
                 End If
