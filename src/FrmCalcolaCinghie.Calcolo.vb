@@ -11,8 +11,6 @@ Partial Public Class FrmCalcolaCinghie
         ' late-bound, so this relies on Option Strict Off.
         If sender.focused = False Then Exit Sub
 
-        Dim NomeControllo = CStr(sender.name)
-
         ' Any input change discards results that no longer match the inputs.
         DSCinghie.RisultatiCinghia.Clear()
         DSCinghie.RisultatoRaggruppato.Clear()
@@ -268,7 +266,7 @@ Partial Public Class FrmCalcolaCinghie
 
         ' Enter without Ctrl moves focus to the next control. SuppressKeyPress keeps the key from
         ' reaching the box. From the ratio box, focus jumps straight to the power.
-        If tasto = 13 Then
+        If tasto = Keys.Enter Then
             If e.Control = False Then
                 e.SuppressKeyPress = True
 
@@ -291,7 +289,7 @@ Partial Public Class FrmCalcolaCinghie
     End Sub
 
     Private Sub GrdRisultatoRaggruppato_RowEnter(sender As Object, e As DataGridViewCellEventArgs) Handles GrdRisultatoRaggruppato.RowEnter
-        Dim riga, col As Integer
+        Dim riga As Integer
         Dim filtro As String
         Const colonnaNomeTipoSezione As Integer = 0
 
@@ -335,7 +333,6 @@ Partial Public Class FrmCalcolaCinghie
         ' file written is always Cinghie.xml in the chosen folder, replacing any existing one.
         Dim Nome = "Cinghie" & "_" & Data.ToOADate.ToString
         Dim NomeFile = "Cinghie"
-        Dim Cartella = Application.StartupPath.ToString
 
         Dim FB As New FolderBrowserDialog
         FB.Description = "Scegliere la cartella di memorizzazione, file: " & Nome
@@ -403,14 +400,6 @@ Partial Public Class FrmCalcolaCinghie
         End If
 
 
-        Dim NCiclistose As Single
-
-        If Interasse > 0.0 And PotenzaMotrice > 0.0 And RapportoTrasmissione > 0.0 And NumeroGiriMotore > 0.0 Then
-
-            NCiclistose = DiametroMinoreMassimo(RapportoTrasmissione, Interasse)
-
-        End If
-
         Dim TipoCinghia As String
         TipoCinghia = FRmInizio.FiltroTipoCinghia
 
@@ -442,7 +431,7 @@ Partial Public Class FrmCalcolaCinghie
             ' types.
             For Each drTipoSezione In DSCinghie.Tables("TipoSezione").Select("CodiceTipoCinghia like '" & TipoCinghia & "'")
 
-                Dim NomeSezione5 As String = CStr(drTipoSezione("nometiposezione"))
+                Dim NomeSezione As String = CStr(drTipoSezione("nometiposezione"))
                 Dim TipoSezione As String = CStr(drTipoSezione("codicetiposezione"))
                 Dim LunghezzaInterna As Single = CSng(drTipoSezione("LunghezzaRiferimento"))
 
@@ -493,7 +482,7 @@ Partial Public Class FrmCalcolaCinghie
                         For Each drDiampuleg2 In DSCinghie.Tables("DiametriPulegge").Select(FiltroDiamPuleg2)
 
                             '----30/12/2011
-                            Dim DiamPiccoloMinoreRid, DiamPiccoloMaggioreRid, DiamPiccoloMediaRid As Integer
+                            Dim LunghezzaPrimitivaMinima, LunghezzaPrimitivaMassima, LunghezzaPrimitivaMedia As Integer
                             Dim nDiamPicco1 As Integer
 
                             '----------------
@@ -503,16 +492,15 @@ Partial Public Class FrmCalcolaCinghie
                             nDiamPicco1 = CInt(drDiampuleg2("Diametri"))
 
 
-                            ' These hold the pitch lengths from CLunghezzaPrimitiva at minimum,
-                            ' maximum and nominal centre distance. The first two bound the
-                            ' standard lengths searched below.
-                            DiamPiccoloMinoreRid = CLunghezzaPrimitiva(nDiamPicco1, NDiamPicc0, InterasseMinimo)
-                            DiamPiccoloMaggioreRid = CLunghezzaPrimitiva(nDiamPicco1, NDiamPicc0, InterasseMassimo)
-                            DiamPiccoloMediaRid = CLunghezzaPrimitiva(nDiamPicco1, NDiamPicc0, Interasse)
+                            ' Pitch lengths at minimum, maximum and nominal centre distance. The
+                            ' first two bound the standard lengths searched below.
+                            LunghezzaPrimitivaMinima = CLunghezzaPrimitiva(nDiamPicco1, NDiamPicc0, InterasseMinimo)
+                            LunghezzaPrimitivaMassima = CLunghezzaPrimitiva(nDiamPicco1, NDiamPicc0, InterasseMassimo)
+                            LunghezzaPrimitivaMedia = CLunghezzaPrimitiva(nDiamPicco1, NDiamPicc0, Interasse)
 
                             Dim TrovaLunghezzaPrimitiva1 As String
                             TrovaLunghezzaPrimitiva1 = "CodiceTipoSezione like '" & TipoSezione & _
-                                            "' and Lunghezzaprim >= " & DiamPiccoloMinoreRid & " and Lunghezzaprim <= " & DiamPiccoloMaggioreRid
+                                            "' and Lunghezzaprim >= " & LunghezzaPrimitivaMinima & " and Lunghezzaprim <= " & LunghezzaPrimitivaMassima
 
 
                             '----filtro Lunghezza Primitiva
@@ -531,12 +519,12 @@ Partial Public Class FrmCalcolaCinghie
 
                                     NLunghPrimitiva1 = drLunghPrimitiva("LunghezzaPrim")
 
-                                    InterasseCorretto = VBCalcolaCinghie.InterasseCorretto(Interasse, DiamPiccoloMediaRid, NLunghPrimitiva1)
+                                    InterasseCorretto = VBCalcolaCinghie.InterasseCorretto(Interasse, LunghezzaPrimitivaMedia, NLunghPrimitiva1)
 
                                     '----fine InterasseCorretto
 
 
-                                    Dim DiamPiccoloInizialeRidotto As Single = nDiamPicco1 / NDiamPicc0
+                                    Dim RapportoTrasmCalcolato As Single = nDiamPicco1 / NDiamPicc0
 
                                     Dim PBU8980 As Single
                                     Dim PAU8980 As Single
@@ -544,13 +532,13 @@ Partial Public Class FrmCalcolaCinghie
                                     Dim sCL_UNI As Single
 
                                     PBU8980 = CalcolaPotenzaBaseUNI8980(ArrayCoefficienti, NumeroGiriMotore, NDiamPicc0)
-                                    PAU8980 = CalcolaPotenzaAddizionaleUNI8980(ArrayCoefficienti, GiriMotore, NDiamPicc0, DiamPiccoloInizialeRidotto)
+                                    PAU8980 = CalcolaPotenzaAddizionaleUNI8980(ArrayCoefficienti, GiriMotore, NDiamPicc0, RapportoTrasmCalcolato)
 
-                                    Dim Coeff_Cldada As Single
+                                    Dim sCL As Single
 
-                                    Coeff_Cldada = Coeff_CL(LunghezzaInterna, NLunghPrimitiva1)
+                                    sCL = Coeff_CL(LunghezzaInterna, NLunghPrimitiva1)
 
-                                    sCL_UNI = Coeff_CLUNI8980(NLunghPrimitiva1, DiamPiccoloMediaRid, ArrayCoefficienti(4), NDiamPicc0, GiriMotore)
+                                    sCL_UNI = Coeff_CLUNI8980(NLunghPrimitiva1, LunghezzaPrimitivaMedia, ArrayCoefficienti(4), NDiamPicc0, GiriMotore)
 
                                     Dim AngoloAvvolgimentoalfa As Single
 
@@ -562,7 +550,7 @@ Partial Public Class FrmCalcolaCinghie
 
                                     ' Usable power per belt is (base + additional) × CL × Cα: (2.5
                                     ' + 0.5) × 0.95 × 0.98 ≈ 2.79.
-                                    PBUtile_N = (PBU8980 + PAU8980) * Coeff_Cldada * sCAL
+                                    PBUtile_N = (PBU8980 + PAU8980) * sCL * sCAL
 
 
                                     Dim NrCinghie As Single
@@ -589,7 +577,7 @@ Partial Public Class FrmCalcolaCinghie
                                         ' D2/D1 from the requested one, as a fraction: 250/100
                                         ' against 2.4 gives 0.0417. DeltaPercNG is a percentage,
                                         ' so it is divided by 100 before the comparison.
-                                        dP = Math.Abs((DiamPiccoloInizialeRidotto - RapportoTrasmissione) / RapportoTrasmissione)
+                                        dP = Math.Abs((RapportoTrasmCalcolato - RapportoTrasmissione) / RapportoTrasmissione)
 
                                         ' With DeltaPercNG at 0 (empty or unreadable field), no
                                         ' candidate passes and no rows are added.
@@ -648,7 +636,7 @@ Partial Public Class FrmCalcolaCinghie
 
                                             dr("CodiceTipoSezione") = TipoSezione
                                             dr("Numero") = DSCinghie.Tables("RisultatiCinghia").Rows.Count + 1
-                                            dr("NomeTipoSezione") = NomeSezione5
+                                            dr("NomeTipoSezione") = NomeSezione
                                             dr("RPM") = NumeroGiriMotore
                                             dr("Diametro1") = NDiamPicc0
                                             dr("Diametro2") = nDiamPicco1
@@ -658,11 +646,11 @@ Partial Public Class FrmCalcolaCinghie
                                             dr("Interasse") = Interasse
                                             dr("InterasseCalcolato") = InterasseCorretto
                                             dr("CodiceCinghia") = drLunghPrimitiva("CodiceCinghia")
-                                            dr("RapportoRapportiTrasm") = DiamPiccoloInizialeRidotto / RapportoTrasmissione
+                                            dr("RapportoRapportiTrasm") = RapportoTrasmCalcolato / RapportoTrasmissione
                                             dr("RapportoInterassi") = InterasseCorretto / Interasse
                                             dr("PotenzaBaseUNI8980") = PBU8980
                                             dr("PotenzaAddizionaleUNI8980") = PAU8980
-                                            dr("CoeffCL") = Coeff_Cldada
+                                            dr("CoeffCL") = sCL
                                             dr("CoeffCLUNI8980") = sCL_UNI
                                             dr("CoeffCAlfa") = sCAL
                                             ' Adding 0.3 before rounding pushes any fraction from

@@ -213,12 +213,6 @@ Public Class FrmSceltaTipoCinghia
         Dim X2 As Single
         Dim Y2 As Single
         Dim XR As Single
-        Dim YR As Single
-        Dim Angolo As Single
-        Dim K As Single
-        Dim PuntoA As Point
-        Dim PuntoB As Point
-        Dim PuntoC As Point
         ' Pt1 is the 47° line through the knee at 3.8 kW, 5500 rpm, extended to the left edge,
         ' where it sits at about 111 rpm.
         X1 = Xcor(0.1) 'x1

@@ -11,7 +11,7 @@ Public Class FrmTabellaPotenzeCinghie
         Me.Close()
     End Sub
 
-    Private Sub FrmDiametri_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmTabellaPotenzeCinghie_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             InizializzaBinding()
         Catch ex As Exception
@@ -180,7 +180,7 @@ Public Class FrmTabellaPotenzeCinghie
     End Sub
     Private Sub CaricaDatiPotenzaBase(ByRef CodiceTipoSezione As String)
         Dim RigaDiam() As DataRow
-        Dim RigaD, Riga As DataRow
+        Dim Riga As DataRow
         Dim CoeficientiCinghia() As Decimal
         Dim FiltroRiga As String = "CodiceTipoSezione like '" & CodiceTipoSezione & "'"
 
@@ -195,8 +195,7 @@ Public Class FrmTabellaPotenzeCinghie
         If CoefficientiUNI8990(CodiceTipoSezione, CoeficientiCinghia) = False Then Exit Sub
         If TrovaDMassimoMinimo(CodiceTipoSezione, DMax, DMin, nGiriMax, nGIriMIin) = False Then Exit Sub
 
-        Dim Rpmvel As Single
-        Dim VelMot As Single
+        Dim Potenza_UNI8980 As Single
         J = nGIriMIin
         Do While J <= nGiriMax
             Riga = TabellaPotenzaBase.NewRow
@@ -210,13 +209,11 @@ Public Class FrmTabellaPotenzeCinghie
             For Riga_Diametro = 0 To RigaDiam.Length - 1
 
                 Diametro_Pulegge = RigaDiam(Riga_Diametro)("Diametri")
-                VelMot = 0
-                VelMot = CalcolaPotenzaBaseUNI8980(CoeficientiCinghia, J, Diametro_Pulegge)
-                Rpmvel = VelMot
+                Potenza_UNI8980 = CalcolaPotenzaBaseUNI8980(CoeficientiCinghia, J, Diametro_Pulegge)
 
                 ' Cells with zero or negative power are left DBNull and show blank.
-                If Rpmvel > 0 Then
-                    Riga(Riga_Diametro + 1) = Math.Round(Rpmvel, 2)
+                If Potenza_UNI8980 > 0 Then
+                    Riga(Riga_Diametro + 1) = Math.Round(Potenza_UNI8980, 2)
                 End If
 
                 ' Columns after the first diameter reaching DMax stay empty.
@@ -250,8 +247,6 @@ Public Class FrmTabellaPotenzeCinghie
             Dim Riga As DataRow
             Dim RapportoStato As Single
             Dim Potenza_UNI8980 As Single
-            Dim RigaD As DataRow
-            Dim RigaDiam() As DataRow
             Dim CoeficientiCinghia() As Decimal
 
             Npulegge = DVDiametriPulegge.Count
@@ -359,7 +354,7 @@ Public Class FrmTabellaPotenzeCinghie
         Dim J As Integer
         Dim Riga_Diametro As Integer
         Dim Diametro_Pulegge As Integer
-        Dim VelMot As Single
+        Dim Potenza_UNI8980 As Single
 
         Dim RigaDiam() As DataRow
         Dim Riga As DataRow
@@ -373,10 +368,8 @@ Public Class FrmTabellaPotenzeCinghie
         FiltroRiga = "CodiceTipoSezione like '" & StringaCodiceSezione & "'"
         StringaCodiceSezione = CmbTipoSezione.SelectedValue
 
-        ' The second parameter of TrovaDMassimoMinimo is Dmax, so DMin here receives the largest
-        ' measured diameter and DMax the smallest. The test below therefore stops at the largest
-        ' diameter, as CaricaDatiPotenzaBase does.
-        If TrovaDMassimoMinimo(StringaCodiceSezione, DMin, DMax, nGiriMax, nGiriMIni) = False Then Exit Sub
+        ' The test below stops at the largest measured diameter, as CaricaDatiPotenzaBase does.
+        If TrovaDMassimoMinimo(StringaCodiceSezione, DMax, DMin, nGiriMax, nGiriMIni) = False Then Exit Sub
 
         Npulegge = DVDiametriPulegge.Count
 
@@ -392,14 +385,14 @@ Public Class FrmTabellaPotenzeCinghie
 
                 Diametro_Pulegge = RigaDiam(Riga_Diametro)("Diametri")
 
-                VelMot = CalcolaPotenzaBaseUNI8980(CoeficientiCinghia, J, Diametro_Pulegge)
+                Potenza_UNI8980 = CalcolaPotenzaBaseUNI8980(CoeficientiCinghia, J, Diametro_Pulegge)
 
 
-                If VelMot > 0 Then
-                    Riga(Riga_Diametro + 1) = Math.Round(VelMot, 2)
+                If Potenza_UNI8980 > 0 Then
+                    Riga(Riga_Diametro + 1) = Math.Round(Potenza_UNI8980, 2)
                 End If
 
-                If Diametro_Pulegge >= DMin Then
+                If Diametro_Pulegge >= DMax Then
                     Exit For
                 End If
             Next

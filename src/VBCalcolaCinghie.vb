@@ -43,8 +43,6 @@ Module VBCalcolaCinghie
         Dim Potenza As Single
         Dim Ws As Single = VelocitaAngolare(NumeroGiri)
         Dim V1 As Single = Ws * Db
-        Dim V2 As Single = V1 ^ 2
-        Dim V4 As Single = CSng(Math.Log10(V1))
         ' V5 is ω·Db/2000, the rim speed in m/s when Db is in mm and ω in rad/s. Above 34 the
         ' model is not applied and the power is reported as 0.
         Dim V5 As Single = Ws * Db / 2000
@@ -445,7 +443,7 @@ Module VBCalcolaCinghie
     ''' <param name="Diametro">Diametro Minore della puleggia relativa al Tipo di cinghia in uso</param>
     ''' <param name="RappTrasm">Rapporto di trasmissione Giri Corretti</param>
     ''' <returns>Potenza base dipendente dal Tipo di Cinghia espressa in W (Watt)</returns>
-    Private Function AkakPotenzaBase(ByVal TipoCinghia As String, ByRef NumeroGiri As Single, ByRef Diametro As Single, ByVal RappTrasm As Single) As Single
+    Private Function AbakPotenzaBase(ByVal TipoCinghia As String, ByRef NumeroGiri As Single, ByRef Diametro As Single, ByVal RappTrasm As Single) As Single
 
         Dim A, B, C As Single
         Dim PotenzaBase As Single = 0
@@ -554,8 +552,6 @@ Module VBCalcolaCinghie
         Dim Coeffc(4) As Decimal
         Dim Ws As Single = VelocitaAngolare(NumeroGiri)
         Dim V1 As Single = Ws * Db
-        Dim V2 As Single = V1 ^ 2
-        Dim V4 As Single = CSng(Math.Log10(V1))
         CoefficientiUNI8990(TipoCinghia, Coeffc)
         C1 = Coeffc(1)
         C2 = Coeffc(2)
@@ -615,7 +611,7 @@ Module VBCalcolaCinghie
             Case Else
                 Return 0
         End Select
-        ' Same form as AkakPotenzaBase but with the plain diameter and no final factor. Unknown
+        ' Same form as AbakPotenzaBase but with the plain diameter and no final factor. Unknown
         ' types give 0.
         Return ((A * V1 ^ -0.09) - (B / Dk) - (C * V1 ^ 2)) * V1
     End Function
