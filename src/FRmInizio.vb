@@ -4,7 +4,7 @@ Public Class FRmInizio
     Friend FiltroNomeCinghia As String = "Trapezoidali classiche"
     Friend FiltroTipoCinghiaStretta As String = "S"
 
-    Private Sub MdiInizio_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FRmInizio_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Imposto la maschera di calcolo delle cinghie in primo piano
         FrmCalcolaCinghie.MdiParent = Me
 
@@ -32,7 +32,7 @@ Public Class FRmInizio
         End
     End Sub
 
-    Private Sub MnuCinghie_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdCinghie.Click
+    Private Sub CmdCinghie_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdCinghie.Click
         'Carico il form dei calcoli delle cinghie
         FrmCalcolaCinghie.Show()
     End Sub

@@ -4,7 +4,7 @@ Public Class FrmArchiviSezioni
         Me.Close()
     End Sub
 
-    Private Sub FrmArchiviSezione_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmArchiviSezioni_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             InizializzaBinding()
             ' An empty filtered view makes this throw. The form then opens with blank fields.

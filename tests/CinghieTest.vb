@@ -38,7 +38,7 @@ Public Class CinghieTest
                    ' Closed and opened again with Cinghie, the belt window still sizes drives.
                    Forms.FrmCalcolaCinghie.Close()
                    Attendi()
-                   Gestore(inizio, "MnuCinghie_Click")
+                   Gestore(inizio, "CmdCinghie_Click")
                    Attendi()
                    Assert.True(Forms.FrmCalcolaCinghie.Visible)
                    Assert.Equal(13, (From r In DSCinghie.CoefficientiCUNI8980 Select r("CodiceSezione") Distinct).Count())

@@ -156,7 +156,7 @@ Friend Module Interfaccia
         Avvia()
         Esegui(Sub()
                    If Not Forms.FRmInizio.Visible Then Forms.FRmInizio.Show()
-                   If Not Forms.FrmCalcolaCinghie.Visible Then Gestore(Forms.FRmInizio, "MnuCinghie_Click")
+                   If Not Forms.FrmCalcolaCinghie.Visible Then Gestore(Forms.FRmInizio, "CmdCinghie_Click")
                    Attendi()
                End Sub)
     End Sub
