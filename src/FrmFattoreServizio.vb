@@ -120,10 +120,9 @@ Public Class FrmFattoreServizio
             Exit Sub
         End If
         IndiceMotore = "0"
-        ' IndiceOre takes the duty class index and IndiceTipoServizio the hours index; the table
-        ' keys expect duty (0-3) first and hours (0-2) second.
-        IndiceOre = CmbTipoServizio.SelectedIndex.ToString
-        IndiceTipoServizio = CmbOreServizio.SelectedIndex.ToString
+        ' The table keys expect duty (0-3) first and hours (0-2) second.
+        IndiceTipoServizio = CmbTipoServizio.SelectedIndex.ToString
+        IndiceOre = CmbOreServizio.SelectedIndex.ToString
         ' The table knows two motor groups: 0 for normal-torque AC, shunt DC, multi-cylinder
         ' engines and turbines, 1 for the rest. Any other index keeps "0".
         Select Case CmbTipoMotore.SelectedIndex
@@ -148,7 +147,7 @@ Public Class FrmFattoreServizio
         ' The code is three digits: duty class index, daily hours index, then motor group.
         ' Example: Servizi Gravosi (2), Normale 8-16 h (1) and a high-torque AC motor (group 1)
         ' give "211", which maps to 1.5.
-        Codice = IndiceOre & IndiceTipoServizio & IndiceMotore
+        Codice = IndiceTipoServizio & IndiceOre & IndiceMotore
         EtiFatServTrapezie.Text = AggiornaFattoreTrapezie(Codice).ToString
         ' The text is passed, not the Single, so the sizing window gets the value in the current
         ' culture's format, for example "1,2" under an Italian locale.
