@@ -52,6 +52,13 @@ Public Class FrmArchiviDiametri
     End Sub
 
     ''' <summary>
+    ''' Enter keeps the choice: under Mono its key press in a combo's text clears SelectedIndex.
+    ''' </summary>
+    Private Sub Combo_KeyDown(sender As Object, e As KeyEventArgs) Handles CmbTipoCinghia.KeyDown
+        If e.KeyCode = Keys.Enter Then e.SuppressKeyPress = True
+    End Sub
+
+    ''' <summary>
     ''' Shared by the combo and all three option buttons, so every change of section or level
     ''' rebuilds the filter from the section name shown. If no option is checked, the view stays
     ''' unfiltered.

@@ -38,6 +38,13 @@ Public Class FrmArchiviSezioni
         Call MsgBar("Binding ", Nothing)
     End Sub
 
+    ''' <summary>
+    ''' Enter keeps the choice: under Mono its key press in a combo's text clears SelectedIndex.
+    ''' </summary>
+    Private Sub Combo_KeyDown(sender As Object, e As KeyEventArgs) Handles CmbTipoCinghia.KeyDown
+        If e.KeyCode = Keys.Enter Then e.SuppressKeyPress = True
+    End Sub
+
     Private Sub CmbTipoCinghia_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmbTipoCinghia.SelectedIndexChanged
         Dim CodiceTipoSezione As String = CmbTipoCinghia.SelectedValue
         EtiAltezza.Text = CmbTipoCinghia.SelectedItem("Altezza")

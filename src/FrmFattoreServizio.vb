@@ -103,6 +103,13 @@ Public Class FrmFattoreServizio
         Return
     End Sub
 
+    ''' <summary>
+    ''' Enter keeps the choice: under Mono its key press in a combo's text clears SelectedIndex.
+    ''' </summary>
+    Private Sub Combo_KeyDown(sender As Object, e As KeyEventArgs) Handles CmbTipoServizio.KeyDown, CmbOreServizio.KeyDown, CmbTipoMotore.KeyDown, CmbTipoCinghie.KeyDown
+        If e.KeyCode = Keys.Enter Then e.SuppressKeyPress = True
+    End Sub
+
     Private Sub CambiaIndice(sender As System.Object,
                              e As System.EventArgs) _
         Handles CmbTipoServizio.TextChanged,

@@ -407,6 +407,13 @@ Public Class FrmTabellaPotenzeCinghie
         Loop
     End Sub
 
+    ''' <summary>
+    ''' Enter keeps the choice: under Mono its key press in a combo's text clears SelectedIndex.
+    ''' </summary>
+    Private Sub Combo_KeyDown(sender As Object, e As KeyEventArgs) Handles CmbTipoCinghia.KeyDown, CmbTipoSezione.KeyDown
+        If e.KeyCode = Keys.Enter Then e.SuppressKeyPress = True
+    End Sub
+
     Private Sub CmbTipoSezione_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbTipoSezione.SelectedIndexChanged
         Dim S As String = CmbTipoSezione.SelectedValue
 

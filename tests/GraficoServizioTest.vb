@@ -70,13 +70,17 @@ Public Class GraficoServizioTest
                  scegli("CmbTipoServizio", 0)
                  scegli("CmbOreServizio", 0)
                  fattori.Add(Trova(Of Label)(f, "EtiFatServTrapezie").Text)
+                 ' Chosen with the keyboard, as a user does: arrows, then Enter.
+                 Premi(Trova(Of ComboBox)(f, "CmbTipoServizio"), "{DOWN}{DOWN}{ENTER}")
+                 scegli("CmbOreServizio", 1)
+                 fattori.Add(Trova(Of Label)(f, "EtiFatServTrapezie").Text)
                  scegli("CmbTipoServizio", 2)
                  scegli("CmbOreServizio", 1)
                  scegli("CmbTipoMotore", 2)
                  fattori.Add(Trova(Of Label)(f, "EtiFatServTrapezie").Text)
              End Sub)
         Assert.Contains("ad alta coppia", spiegazione)
-        Assert.Equal({1.5F, 1.8F, 1.0F, 1.5F}.Select(Function(v) v.ToString()), fattori)
+        Assert.Equal({1.5F, 1.8F, 1.0F, 1.3F, 1.5F}.Select(Function(v) v.ToString()), fattori)
         Esegui(Sub()
                    Dim cinghie = Forms.FrmCalcolaCinghie
                    Assert.Equal(1.5F.ToString(), cinghie.TxtFattoreServizio.Text)

@@ -109,6 +109,19 @@ Friend Module Interfaccia
         Next
     End Sub
 
+    ''' <summary>
+    ''' Presses the keys (SendKeys' notation) in the control, through Mono's own key handling, as
+    ''' SendKeys does; SendKeys itself finds no active window under Xvfb without a window manager.
+    ''' </summary>
+    Friend Sub Premi(controllo As Control, tasti As String)
+        controllo.Focus()
+        GetType(SendKeys).GetMethod("Parse", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, {tasti})
+        Dim coda = CType(GetType(SendKeys).GetField("keys", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), Collections.Queue)
+        GetType(SendKeys).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("SendInput", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, {controllo.Handle, coda})
+        coda.Clear()
+        Attendi()
+    End Sub
+
     ''' <summary>The control of that name, anywhere inside the form.</summary>
     Friend Function Trova(Of T As Control)(contenitore As Control, nome As String) As T
         Return CType(contenitore.Controls.Find(nome, True).First(), T)
