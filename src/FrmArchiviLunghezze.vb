@@ -112,11 +112,12 @@ Public Class FrmArchiviLunghezze
 
     ''' <summary>
     ''' Mono never raises DefaultValuesNeeded, so a row added from the navigator takes the same
-    ''' defaults once the grid shows it.
+    ''' defaults once the grid shows it, and becomes the current row, as it does on .NET.
     ''' </summary>
     Private Sub RigaAggiunta(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
             GrdLunghezze_DefaultValuesNeeded(GrdLunghezze, New DataGridViewRowEventArgs(GrdLunghezze.Rows(e.NewIndex)))
+            BdsLunghezzeCinghie.Position = e.NewIndex
         End If
     End Sub
 

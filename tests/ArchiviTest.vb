@@ -84,6 +84,7 @@ Public Class ArchiviTest
                  Trova(Of BindingNavigator)(f, "BdnLunghezzeCinghie").AddNewItem.PerformClick()
                  Attendi()
                  Dim nuova = griglia.Rows.Cast(Of DataGridViewRow).Last(Function(r) r.DataBoundItem IsNot Nothing).Index
+                 Assert.Equal(nuova, griglia.CurrentRow.Index)
                  Assert.Equal("A", griglia("NomeTipoSezione", nuova).Value)
                  Digita(griglia, "LunghezzaPrim", nuova, "3001")
                  Assert.Equal(2968, CInt(griglia("LunghezzaIntEst", nuova).Value))
@@ -124,6 +125,7 @@ Public Class ArchiviTest
                  Trova(Of BindingNavigator)(f, "BdnDiametri").AddNewItem.PerformClick()
                  Attendi()
                  Dim nuova = griglia.Rows.Cast(Of DataGridViewRow).Last(Function(r) r.DataBoundItem IsNot Nothing).Index
+                 Assert.Equal(nuova, griglia.CurrentRow.Index)
                  Digita(griglia, "Diametro", nuova, "285")
                  Trova(Of Button)(f, "CmdSalva").PerformClick()
              End Sub)
